@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl3Rika_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl3San_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl3Sya_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl3San_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl3Sya_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl3Koku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl3Sya_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl3Sya_1 As System.Windows.Forms.Label
+    Friend WithEvents Name3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl3Koku_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl3Koku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl3Koku_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl3Koku_1 As System.Windows.Forms.Label
+    Friend WithEvents P_Name5 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl5On_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Sei_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5On_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Rika_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5On_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Sei_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Sei_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Rika_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5San_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Rika_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5San_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Rika_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5San_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Sya_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5San_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Sya_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Koku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Sya_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Sya_1 As System.Windows.Forms.Label
+    Friend WithEvents Name5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Koku_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Koku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Koku_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Koku_1 As System.Windows.Forms.Label
+    Friend WithEvents P_Name4 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl4On_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Sei_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4On_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Rika_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4On_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Sei_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Sei_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Rika_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4San_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Rika_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4San_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Rika_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4San_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Sya_2 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl4San_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Sya_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Koku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Sya_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Sya_1 As System.Windows.Forms.Label
+    Friend WithEvents Name4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Koku_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Koku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Koku_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Koku_1 As System.Windows.Forms.Label
+    Friend WithEvents P_Name15 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl15On_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15Sei_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15On_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15Rika_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15On_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15Sei_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15Sei_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15Rika_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15San_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15Rika_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15San_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15Rika_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15San_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15Sya_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15San_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15Sya_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15Koku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15Sya_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15Sya_1 As System.Windows.Forms.Label
+    Friend WithEvents Name15 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15Koku_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15Koku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15Koku_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15Koku_1 As System.Windows.Forms.Label
+    Friend WithEvents P_Name9 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl9On_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Sei_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9On_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Rika_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9On_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Sei_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Sei_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Rika_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9San_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Rika_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9San_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Rika_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9San_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Sya_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9San_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Sya_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Koku_4 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl14On_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl14Sei_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl14On_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl14Rika_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl14On_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl14Sei_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl14Sei_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl14Rika_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl14San_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl14Rika_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl14San_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl14Rika_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl14San_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl14Sya_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl14San_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl14Sya_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl14Koku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl14Sya_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl14Sya_1 As System.Windows.Forms.Label
+    Friend WithEvents Name14 As System.Windows.Forms.Label
+    Friend WithEvents Lbl14Koku_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl14Koku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl14Koku_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl14Koku_1 As System.Windows.Forms.Label
+    Friend WithEvents P_Name13 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl13On_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl13Sei_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl13On_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl13Rika_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl13On_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl13Sei_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl13Sei_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl13Rika_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl13San_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl13Rika_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl13San_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl13Rika_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl13San_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl13Sya_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl13San_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl13Sya_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl13Koku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl13Sya_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl13Sya_1 As System.Windows.Forms.Label
+    Friend WithEvents Name13 As System.Windows.Forms.Label
+    Friend WithEvents Lbl13Koku_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl13Koku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl13Koku_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl13Koku_1 As System.Windows.Forms.Label
+    Friend WithEvents P_Name12 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl12On_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12Sei_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12On_2 As System.Windows.Forms.Label
+End Class

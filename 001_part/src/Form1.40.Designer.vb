@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl12Rika_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12On_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12Sei_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12Sei_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12Rika_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12San_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12Rika_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12San_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12Rika_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12San_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12Sya_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12San_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12Sya_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12Koku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12Sya_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12Sya_1 As System.Windows.Forms.Label
+    Friend WithEvents Name12 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12Koku_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12Koku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12Koku_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12Koku_1 As System.Windows.Forms.Label
+    Friend WithEvents P_Name11 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl11On_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Sei_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11On_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Rika_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11On_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Sei_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Sei_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Rika_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11San_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Rika_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11San_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Rika_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11San_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Sya_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11San_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Sya_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Koku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Sya_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Sya_1 As System.Windows.Forms.Label
+    Friend WithEvents Name11 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Koku_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Koku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Koku_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Koku_1 As System.Windows.Forms.Label
+    Friend WithEvents P_Name19 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl19On_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19Sei_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19On_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19Rika_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19On_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19Sei_2 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl19Sei_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19Rika_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19San_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19Rika_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19San_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19Rika_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19San_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19Sya_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19San_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19Sya_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19Koku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19Sya_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19Sya_1 As System.Windows.Forms.Label
+    Friend WithEvents Name19 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19Koku_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19Koku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19Koku_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19Koku_1 As System.Windows.Forms.Label
+    Friend WithEvents P_Name18 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl18On_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18Sei_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18On_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18Rika_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18On_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18Sei_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18Sei_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18Rika_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18San_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18Rika_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18San_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18Rika_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18San_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18Sya_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18San_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18Sya_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18Koku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18Sya_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18Sya_1 As System.Windows.Forms.Label
+    Friend WithEvents Name18 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18Koku_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18Koku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18Koku_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18Koku_1 As System.Windows.Forms.Label
+    Friend WithEvents P_Name17 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl17On_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Sei_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17On_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Rika_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17On_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Sei_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Sei_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Rika_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17San_4 As System.Windows.Forms.Label
+End Class

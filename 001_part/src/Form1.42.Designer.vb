@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl17Rika_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17San_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Rika_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17San_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Sya_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17San_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Sya_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Koku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Sya_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Sya_1 As System.Windows.Forms.Label
+    Friend WithEvents Name17 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Koku_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Koku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Koku_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Koku_1 As System.Windows.Forms.Label
+    Friend WithEvents P_Name16 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl16On_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Sei_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16On_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Rika_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16On_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Sei_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Sei_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Rika_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16San_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Rika_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16San_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Rika_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16San_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Sya_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16San_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Sya_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Koku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Sya_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Sya_1 As System.Windows.Forms.Label
+    Friend WithEvents Name16 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Koku_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Koku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Koku_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Koku_1 As System.Windows.Forms.Label
+    Friend WithEvents P_Name20 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl20On_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20Sei_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20On_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20Rika_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20On_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20Sei_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20Sei_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20Rika_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20San_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20Rika_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20San_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20Rika_1 As System.Windows.Forms.Label
+End Class

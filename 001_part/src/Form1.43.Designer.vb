@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl20San_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20Sya_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20San_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20Sya_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20Koku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20Sya_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20Sya_1 As System.Windows.Forms.Label
+    Friend WithEvents Name20 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20Koku_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20Koku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20Koku_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20Koku_1 As System.Windows.Forms.Label
+    Friend WithEvents P_Name24 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl24On_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Sei_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24On_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Rika_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24On_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Sei_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Sei_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Rika_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24San_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Rika_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24San_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Rika_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24San_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Sya_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24San_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Sya_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Koku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Sya_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Sya_1 As System.Windows.Forms.Label
+    Friend WithEvents Name24 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Koku_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Koku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Koku_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Koku_1 As System.Windows.Forms.Label
+    Friend WithEvents P_Name23 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl23On_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl23Sei_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl23On_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl23Rika_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl23On_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl23Sei_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl23Sei_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl23Rika_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl23San_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl23Rika_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl23San_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl23Rika_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl23San_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl23Sya_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl23San_2 As System.Windows.Forms.Label
+End Class

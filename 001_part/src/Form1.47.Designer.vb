@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl27Sei_3 As Label
+    Friend WithEvents Lbl27On_2 As Label
+    Friend WithEvents Lbl27Rika_4 As Label
+    Friend WithEvents Lbl27On_1 As Label
+    Friend WithEvents Lbl27Sei_2 As Label
+    Friend WithEvents Lbl27Sei_1 As Label
+    Friend WithEvents Lbl27Rika_3 As Label
+    Friend WithEvents Lbl27San_4 As Label
+    Friend WithEvents Lbl27Rika_2 As Label
+    Friend WithEvents Lbl27San_1 As Label
+    Friend WithEvents Lbl27Rika_1 As Label
+    Friend WithEvents Lbl27San_3 As Label
+    Friend WithEvents Lbl27Sya_2 As Label
+    Friend WithEvents Lbl27San_2 As Label
+    Friend WithEvents Lbl27Sya_4 As Label
+    Friend WithEvents Lbl27Koku_4 As Label
+    Friend WithEvents Lbl27Sya_3 As Label
+    Friend WithEvents Lbl27Sya_1 As Label
+    Friend WithEvents Name27 As Label
+    Friend WithEvents Lbl27Koku_5 As Label
+    Friend WithEvents Lbl27Koku_3 As Label
+    Friend WithEvents Lbl27Koku_2 As Label
+    Friend WithEvents Lbl27Koku_1 As Label
+    Friend WithEvents P_Name26 As Panel
+    Friend WithEvents Lbl26On_3 As Label
+    Friend WithEvents Lbl26Sei_3 As Label
+    Friend WithEvents Lbl26On_2 As Label
+    Friend WithEvents Lbl26Rika_4 As Label
+    Friend WithEvents Lbl26On_1 As Label
+    Friend WithEvents Lbl26Sei_2 As Label
+    Friend WithEvents Lbl26Sei_1 As Label
+    Friend WithEvents Lbl26Rika_3 As Label
+    Friend WithEvents Lbl26San_4 As Label
+    Friend WithEvents Lbl26Rika_2 As Label
+    Friend WithEvents Lbl26San_1 As Label
+    Friend WithEvents Lbl26Rika_1 As Label
+    Friend WithEvents Lbl26San_3 As Label
+    Friend WithEvents Lbl26Sya_2 As Label
+    Friend WithEvents Lbl26San_2 As Label
+    Friend WithEvents Lbl26Sya_4 As Label
+    Friend WithEvents Lbl26Koku_4 As Label
+    Friend WithEvents Lbl26Sya_3 As Label
+    Friend WithEvents Lbl26Sya_1 As Label
+    Friend WithEvents Name26 As Label
+    Friend WithEvents Lbl26Koku_5 As Label
+    Friend WithEvents Lbl26Koku_3 As Label
+    Friend WithEvents Lbl26Koku_2 As Label
+    Friend WithEvents Lbl26Koku_1 As Label
+    Friend WithEvents Split_Seiseki1 As SplitContainer
+    Friend WithEvents P_Name35 As Panel
+    Friend WithEvents Lbl35On_3 As Label
+    Friend WithEvents Lbl35Sei_3 As Label
+    Friend WithEvents Lbl35On_2 As Label
+End Class

@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl35Rika_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl35On_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl35Sei_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl35Sei_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl35Rika_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl35San_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl35Rika_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl35San_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl35Rika_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl35San_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl35Sya_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl35San_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl35Sya_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl35Koku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl35Sya_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl35Sya_1 As System.Windows.Forms.Label
+    Friend WithEvents Name35 As System.Windows.Forms.Label
+    Friend WithEvents Lbl35Koku_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl35Koku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl35Koku_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl35Koku_1 As System.Windows.Forms.Label
+    Friend WithEvents P_Name34 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl34On_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34Sei_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34On_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34Rika_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34On_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34Sei_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34Sei_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34Rika_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34San_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34Rika_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34San_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34Rika_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34San_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34Sya_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34San_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34Sya_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34Koku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34Sya_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34Sya_1 As System.Windows.Forms.Label
+    Friend WithEvents Name34 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34Koku_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34Koku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34Koku_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34Koku_1 As System.Windows.Forms.Label
+    Friend WithEvents P_Name33 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl33On_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33Sei_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33On_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33Rika_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33On_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33Sei_2 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl33Sei_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33Rika_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33San_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33Rika_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33San_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33Rika_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33San_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33Sya_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33San_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33Sya_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33Koku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33Sya_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33Sya_1 As System.Windows.Forms.Label
+    Friend WithEvents Name33 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33Koku_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33Koku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33Koku_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33Koku_1 As System.Windows.Forms.Label
+    Friend WithEvents P_Name32 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl32On_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32Sei_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32On_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32Rika_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32On_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32Sei_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32Sei_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32Rika_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32San_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32Rika_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32San_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32Rika_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32San_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32Sya_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32San_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32Sya_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32Koku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32Sya_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32Sya_1 As System.Windows.Forms.Label
+    Friend WithEvents Name32 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32Koku_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32Koku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32Koku_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32Koku_1 As System.Windows.Forms.Label
+    Friend WithEvents P_Name31 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl31On_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31Sei_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31On_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31Rika_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31On_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31Sei_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31Sei_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31Rika_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31San_4 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl31Rika_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31San_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31Rika_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31San_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31Sya_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31San_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31Sya_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31Koku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31Sya_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31Sya_1 As System.Windows.Forms.Label
+    Friend WithEvents Name31 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31Koku_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31Koku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31Koku_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31Koku_1 As System.Windows.Forms.Label
+    Friend WithEvents P_Name40 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl40On_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40Sei_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40On_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40Rika_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40On_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40Sei_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40Sei_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40Rika_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40San_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40Rika_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40San_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40Rika_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40San_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40Sya_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40San_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40Sya_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40Koku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40Sya_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40Sya_1 As System.Windows.Forms.Label
+    Friend WithEvents Name40 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40Koku_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40Koku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40Koku_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40Koku_1 As System.Windows.Forms.Label
+    Friend WithEvents P_Name39 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl39On_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39Sei_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39On_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39Rika_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39On_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39Sei_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39Sei_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39Rika_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39San_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39Rika_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39San_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39Rika_1 As System.Windows.Forms.Label
+End Class

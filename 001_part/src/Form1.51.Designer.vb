@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl39San_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39Sya_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39San_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39Sya_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39Koku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39Sya_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39Sya_1 As System.Windows.Forms.Label
+    Friend WithEvents Name39 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39Koku_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39Koku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39Koku_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39Koku_1 As System.Windows.Forms.Label
+    Friend WithEvents P_Name38 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl38On_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Sei_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38On_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Rika_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38On_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Sei_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Sei_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Rika_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38San_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Rika_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38San_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Rika_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38San_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Sya_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38San_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Sya_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Koku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Sya_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Sya_1 As System.Windows.Forms.Label
+    Friend WithEvents Name38 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Koku_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Koku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Koku_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Koku_1 As System.Windows.Forms.Label
+    Friend WithEvents P_Name37 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl37On_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37Sei_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37On_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37Rika_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37On_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37Sei_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37Sei_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37Rika_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37San_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37Rika_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37San_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37Rika_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37San_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37Sya_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37San_2 As System.Windows.Forms.Label
+End Class

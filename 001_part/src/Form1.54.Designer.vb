@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl2Kou_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl2Kou_6 As System.Windows.Forms.Label
+    Friend WithEvents Lbl2Kou_10 As System.Windows.Forms.Label
+    Friend WithEvents Lbl2Kou_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl2Kou_8 As System.Windows.Forms.Label
+    Friend WithEvents Lbl2Kou_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl2Kou_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl2Kou_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl2Toku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl2Toku_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl2Toku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl2Toku_2 As System.Windows.Forms.Label
+    Friend WithEvents Name2_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40On_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39On_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38On_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37On_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl36On_4 As System.Windows.Forms.Label
+    Friend WithEvents P_Name12_2 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl12Kou_9 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12Kou_7 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12Kou_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12Kou_6 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12Kou_10 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12Kou_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12Kou_8 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12Kou_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12Kou_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12Kou_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12Toku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12Toku_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12Toku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl12Toku_2 As System.Windows.Forms.Label
+    Friend WithEvents Name12_2 As System.Windows.Forms.Label
+    Friend WithEvents P_Name11_2 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl11Kou_9 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Kou_7 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Kou_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Kou_6 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Kou_10 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Kou_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Kou_8 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Kou_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Kou_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Kou_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Toku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Toku_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Toku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Toku_2 As System.Windows.Forms.Label
+    Friend WithEvents Name11_2 As System.Windows.Forms.Label
+    Friend WithEvents P_Name10_2 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl10Kou_9 As System.Windows.Forms.Label
+    Friend WithEvents Lbl10Kou_7 As System.Windows.Forms.Label
+End Class

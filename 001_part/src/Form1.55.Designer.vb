@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl10Kou_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl10Kou_6 As System.Windows.Forms.Label
+    Friend WithEvents Lbl10Kou_10 As System.Windows.Forms.Label
+    Friend WithEvents Lbl10Kou_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl10Kou_8 As System.Windows.Forms.Label
+    Friend WithEvents Lbl10Kou_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl10Kou_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl10Kou_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl10Toku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl10Toku_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl10Toku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl10Toku_2 As System.Windows.Forms.Label
+    Friend WithEvents Name10_2 As System.Windows.Forms.Label
+    Friend WithEvents P_Name9_2 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl9Kou_9 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Kou_7 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Kou_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Kou_6 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Kou_10 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Kou_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Kou_8 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Kou_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Kou_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Kou_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Toku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Toku_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Toku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Toku_2 As System.Windows.Forms.Label
+    Friend WithEvents Name9_2 As System.Windows.Forms.Label
+    Friend WithEvents P_Name8_2 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl8Kou_9 As System.Windows.Forms.Label
+    Friend WithEvents Lbl8Kou_7 As System.Windows.Forms.Label
+    Friend WithEvents Lbl8Kou_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl8Kou_6 As System.Windows.Forms.Label
+    Friend WithEvents Lbl8Kou_10 As System.Windows.Forms.Label
+    Friend WithEvents Lbl8Kou_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl8Kou_8 As System.Windows.Forms.Label
+    Friend WithEvents Lbl8Kou_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl8Kou_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl8Kou_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl8Toku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl8Toku_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl8Toku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl8Toku_2 As System.Windows.Forms.Label
+    Friend WithEvents Name8_2 As System.Windows.Forms.Label
+    Friend WithEvents P_Name7_2 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl7Kou_9 As System.Windows.Forms.Label
+    Friend WithEvents Lbl7Kou_7 As System.Windows.Forms.Label
+    Friend WithEvents Lbl7Kou_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl7Kou_6 As System.Windows.Forms.Label
+    Friend WithEvents Lbl7Kou_10 As System.Windows.Forms.Label
+    Friend WithEvents Lbl7Kou_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl7Kou_8 As System.Windows.Forms.Label
+End Class

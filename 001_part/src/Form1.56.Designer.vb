@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl7Kou_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl7Kou_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl7Kou_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl7Toku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl7Toku_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl7Toku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl7Toku_2 As System.Windows.Forms.Label
+    Friend WithEvents Name7_2 As System.Windows.Forms.Label
+    Friend WithEvents P_Name6_2 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl6Kou_9 As System.Windows.Forms.Label
+    Friend WithEvents Lbl6Kou_7 As System.Windows.Forms.Label
+    Friend WithEvents Lbl6Kou_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl6Kou_6 As System.Windows.Forms.Label
+    Friend WithEvents Lbl6Kou_10 As System.Windows.Forms.Label
+    Friend WithEvents Lbl6Kou_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl6Kou_8 As System.Windows.Forms.Label
+    Friend WithEvents Lbl6Kou_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl6Kou_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl6Kou_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl6Toku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl6Toku_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl6Toku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl6Toku_2 As System.Windows.Forms.Label
+    Friend WithEvents Name6_2 As System.Windows.Forms.Label
+    Friend WithEvents P_Name5_2 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl5Kou_9 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Kou_7 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Kou_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Kou_6 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Kou_10 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Kou_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Kou_8 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Kou_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Kou_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Kou_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Toku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Toku_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Toku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Toku_2 As System.Windows.Forms.Label
+    Friend WithEvents Name5_2 As System.Windows.Forms.Label
+    Friend WithEvents P_Name4_2 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl4Kou_9 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Kou_7 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Kou_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Kou_6 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Kou_10 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Kou_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Kou_8 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Kou_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Kou_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Kou_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Toku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Toku_1 As System.Windows.Forms.Label
+End Class

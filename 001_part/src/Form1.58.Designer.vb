@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl17Kou_9 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Kou_7 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Kou_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Kou_6 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Kou_10 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Kou_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Kou_8 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Kou_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Kou_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Kou_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Toku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Toku_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Toku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Toku_2 As System.Windows.Forms.Label
+    Friend WithEvents Name17_2 As System.Windows.Forms.Label
+    Friend WithEvents P_Name16_2 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl16Kou_9 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Kou_7 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Kou_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Kou_6 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Kou_10 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Kou_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Kou_8 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Kou_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Kou_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Kou_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Toku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Toku_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Toku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Toku_2 As System.Windows.Forms.Label
+    Friend WithEvents Name16_2 As System.Windows.Forms.Label
+    Friend WithEvents P_Name15_2 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl15Kou_9 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15Kou_7 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15Kou_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15Kou_6 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15Kou_10 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15Kou_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15Kou_8 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15Kou_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15Kou_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15Kou_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15Toku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15Toku_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15Toku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl15Toku_2 As System.Windows.Forms.Label
+    Friend WithEvents Name15_2 As System.Windows.Forms.Label
+    Friend WithEvents P_Name14_2 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl14Kou_9 As System.Windows.Forms.Label
+    Friend WithEvents Lbl14Kou_7 As System.Windows.Forms.Label
+    Friend WithEvents Lbl14Kou_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl14Kou_6 As System.Windows.Forms.Label
+    Friend WithEvents Lbl14Kou_10 As System.Windows.Forms.Label
+End Class

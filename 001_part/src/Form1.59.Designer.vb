@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TxtBox_URL As System.Windows.Forms.LinkLabel
+    Friend WithEvents P_Name23_2 As Panel
+    Friend WithEvents Lbl23Kou_9 As Label
+    Friend WithEvents Lbl23Kou_7 As Label
+    Friend WithEvents Lbl23Kou_4 As Label
+    Friend WithEvents Lbl23Kou_6 As Label
+    Friend WithEvents Lbl23Kou_10 As Label
+    Friend WithEvents Lbl23Kou_1 As Label
+    Friend WithEvents Lbl23Kou_8 As Label
+    Friend WithEvents Lbl23Kou_5 As Label
+    Friend WithEvents Lbl23Kou_3 As Label
+    Friend WithEvents Lbl23Kou_2 As Label
+    Friend WithEvents Lbl23Toku_4 As Label
+    Friend WithEvents Lbl23Toku_1 As Label
+    Friend WithEvents Lbl23Toku_3 As Label
+    Friend WithEvents Lbl23Toku_2 As Label
+    Friend WithEvents Name23_2 As Label
+    Friend WithEvents P_Name22_2 As Panel
+    Friend WithEvents Lbl22Kou_9 As Label
+    Friend WithEvents Lbl22Kou_7 As Label
+    Friend WithEvents Lbl22Kou_4 As Label
+    Friend WithEvents Lbl22Kou_6 As Label
+    Friend WithEvents Lbl22Kou_10 As Label
+    Friend WithEvents Lbl22Kou_1 As Label
+    Friend WithEvents Lbl22Kou_8 As Label
+    Friend WithEvents Lbl22Kou_5 As Label
+    Friend WithEvents Lbl22Kou_3 As Label
+    Friend WithEvents Lbl22Kou_2 As Label
+    Friend WithEvents Lbl22Toku_4 As Label
+    Friend WithEvents Lbl22Toku_1 As Label
+    Friend WithEvents Lbl22Toku_3 As Label
+    Friend WithEvents Lbl22Toku_2 As Label
+    Friend WithEvents Name22_2 As Label
+    Friend WithEvents P_Name21_2 As Panel
+    Friend WithEvents Lbl21Kou_9 As Label
+    Friend WithEvents Lbl21Kou_7 As Label
+    Friend WithEvents Lbl21Kou_4 As Label
+    Friend WithEvents Lbl21Kou_6 As Label
+    Friend WithEvents Lbl21Kou_10 As Label
+    Friend WithEvents Lbl21Kou_1 As Label
+    Friend WithEvents Lbl21Kou_8 As Label
+    Friend WithEvents Lbl21Kou_5 As Label
+    Friend WithEvents Lbl21Kou_3 As Label
+    Friend WithEvents Lbl21Kou_2 As Label
+    Friend WithEvents Lbl21Toku_4 As Label
+    Friend WithEvents Lbl21Toku_1 As Label
+    Friend WithEvents Lbl21Toku_3 As Label
+    Friend WithEvents Lbl21Toku_2 As Label
+    Friend WithEvents Name21_2 As Label
+    Friend WithEvents P_Name25_2 As Panel
+    Friend WithEvents Lbl25Kou_9 As Label
+    Friend WithEvents Lbl25Kou_7 As Label
+    Friend WithEvents Lbl25Kou_4 As Label
+End Class

@@ -1,0 +1,61 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl25Kou_6 As System.Windows.Forms.Label
+    Friend WithEvents Lbl25Kou_10 As System.Windows.Forms.Label
+    Friend WithEvents Lbl25Kou_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl25Kou_8 As System.Windows.Forms.Label
+    Friend WithEvents Lbl25Kou_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl25Kou_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl25Kou_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl25Toku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl25Toku_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl25Toku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl25Toku_2 As System.Windows.Forms.Label
+    Friend WithEvents Name25_2 As System.Windows.Forms.Label
+    Friend WithEvents P_Name24_2 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl24Kou_9 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Kou_7 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Kou_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Kou_6 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Kou_10 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Kou_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Kou_8 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Kou_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Kou_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Kou_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Toku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Toku_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Toku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Toku_2 As System.Windows.Forms.Label
+    Friend WithEvents Name24_2 As System.Windows.Forms.Label
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents P_Name28_2 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl28Kou_9 As System.Windows.Forms.Label
+    Friend WithEvents Lbl28Kou_7 As System.Windows.Forms.Label
+    Friend WithEvents Lbl28Kou_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl28Kou_6 As System.Windows.Forms.Label
+    Friend WithEvents Lbl28Kou_10 As System.Windows.Forms.Label
+    Friend WithEvents Lbl28Kou_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl28Kou_8 As System.Windows.Forms.Label
+    Friend WithEvents Lbl28Kou_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl28Kou_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl28Kou_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl28Toku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl28Toku_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl28Toku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl28Toku_2 As System.Windows.Forms.Label
+    Friend WithEvents Name28_2 As System.Windows.Forms.Label
+    Friend WithEvents P_Name27_2 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl27Kou_9 As System.Windows.Forms.Label
+    Friend WithEvents Lbl27Kou_7 As System.Windows.Forms.Label
+    Friend WithEvents Lbl27Kou_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl27Kou_6 As System.Windows.Forms.Label
+    Friend WithEvents Lbl27Kou_10 As System.Windows.Forms.Label
+    Friend WithEvents Lbl27Kou_1 As System.Windows.Forms.Label
+
+End Class

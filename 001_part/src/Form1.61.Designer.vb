@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl27Kou_8 As System.Windows.Forms.Label
+    Friend WithEvents Lbl27Kou_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl27Kou_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl27Kou_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl27Toku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl27Toku_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl27Toku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl27Toku_2 As System.Windows.Forms.Label
+    Friend WithEvents Name27_2 As System.Windows.Forms.Label
+    Friend WithEvents P_Name26_2 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl26Kou_9 As System.Windows.Forms.Label
+    Friend WithEvents Lbl26Kou_7 As System.Windows.Forms.Label
+    Friend WithEvents Lbl26Kou_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl26Kou_6 As System.Windows.Forms.Label
+    Friend WithEvents Lbl26Kou_10 As System.Windows.Forms.Label
+    Friend WithEvents Lbl26Kou_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl26Kou_8 As System.Windows.Forms.Label
+    Friend WithEvents Lbl26Kou_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl26Kou_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl26Kou_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl26Toku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl26Toku_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl26Toku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl26Toku_2 As System.Windows.Forms.Label
+    Friend WithEvents Name26_2 As System.Windows.Forms.Label
+    Friend WithEvents P_Name29_2 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl29Kou_9 As System.Windows.Forms.Label
+    Friend WithEvents Lbl29Kou_7 As System.Windows.Forms.Label
+    Friend WithEvents Lbl29Kou_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl29Kou_6 As System.Windows.Forms.Label
+    Friend WithEvents Lbl29Kou_10 As System.Windows.Forms.Label
+    Friend WithEvents Lbl29Kou_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl29Kou_8 As System.Windows.Forms.Label
+    Friend WithEvents Lbl29Kou_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl29Kou_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl29Kou_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl29Toku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl29Toku_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl29Toku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl29Toku_2 As System.Windows.Forms.Label
+    Friend WithEvents Name29_2 As System.Windows.Forms.Label
+    Friend WithEvents P_Name37_2 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl37Kou_9 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37Kou_7 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37Kou_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37Kou_6 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37Kou_10 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37Kou_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37Kou_8 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37Kou_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37Kou_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37Kou_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37Toku_4 As System.Windows.Forms.Label
+End Class

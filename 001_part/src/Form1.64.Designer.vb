@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl30Kou_8 As System.Windows.Forms.Label
+    Friend WithEvents Lbl30Kou_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl30Kou_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl30Kou_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl30Toku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl30Toku_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl30Toku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl30Toku_2 As System.Windows.Forms.Label
+    Friend WithEvents Name30_2 As System.Windows.Forms.Label
+    Friend WithEvents P_Name40_2 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl40Kou_9 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40Kou_7 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40Kou_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40Kou_6 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40Kou_10 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40Kou_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40Kou_8 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40Kou_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40Kou_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40Kou_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40Toku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40Toku_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40Toku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl40Toku_2 As System.Windows.Forms.Label
+    Friend WithEvents Name40_2 As System.Windows.Forms.Label
+    Friend WithEvents P_Name39_2 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl39Kou_9 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39Kou_7 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39Kou_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39Kou_6 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39Kou_10 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39Kou_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39Kou_8 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39Kou_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39Kou_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39Kou_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39Toku_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39Toku_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39Toku_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39Toku_2 As System.Windows.Forms.Label
+    Friend WithEvents Name39_2 As System.Windows.Forms.Label
+    Friend WithEvents P_Name38_2 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl38Kou_9 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Kou_7 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Kou_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Kou_6 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Kou_10 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Kou_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Kou_8 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Kou_5 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Kou_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Kou_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Toku_4 As System.Windows.Forms.Label
+End Class

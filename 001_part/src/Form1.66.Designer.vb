@@ -1,0 +1,54 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl39Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl39Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl1Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl1Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl1Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl1Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl1Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl1Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl1Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl1Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl1Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl1Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl1Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl1Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl38Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl34Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl37Zu_1 As System.Windows.Forms.Label
+End Class

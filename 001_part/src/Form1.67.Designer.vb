@@ -1,0 +1,54 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl33Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl33Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl36Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl36Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl36Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl36Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl36Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl36Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl36Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl36Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl36Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl36Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl36Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl36Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl29Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl29Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl29Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl29Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl29Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl29Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl29Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl29Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl29Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl29Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl29Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl29Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl32Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl28Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl28Tai_4 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,54 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl28Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl28Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl28Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl28Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl28Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl28Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl28Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl28Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl28Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl28Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl31Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl24Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl30Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl30Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl30Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl30Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl30Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl30Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl30Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl30Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl30Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl30Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl30Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl30Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl27Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl27Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl27Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl27Tai_3 As System.Windows.Forms.Label
+End Class

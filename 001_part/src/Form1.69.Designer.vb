@@ -1,0 +1,54 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl27Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl27Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl27Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl27Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl27Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl27Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl27Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl27Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl2Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl2Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl2Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl2Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl2Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl2Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl2Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl2Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl2Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl2Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl2Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl2Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl26Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl26Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl26Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl26Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl26Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl26Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl26Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl26Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl26Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl26Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl26Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl26Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl23Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl23Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl23Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl23Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl23Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl23Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl23Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl23Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl23Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl23Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl23Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl23Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl3Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl3Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl3Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl3Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl3Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl3Zu_4 As System.Windows.Forms.Label
+End Class

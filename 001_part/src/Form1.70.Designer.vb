@@ -1,0 +1,54 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl3Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl3Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl3Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl3Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl3Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl3Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl22Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl22Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl22Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl22Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl22Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl22Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl22Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl22Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl22Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl22Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl22Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl22Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl4Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl21Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl21Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl21Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl21Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl21Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl21Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl21Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl21Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl21Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl21Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl21Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl21Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl25Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl25Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl25Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl25Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl25Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl25Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl25Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl25Kate_2 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,54 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl25Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl25Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl25Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl25Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl5Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl6Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl6Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl6Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl6Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl6Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl6Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl6Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl6Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl6Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl6Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl6Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl6Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl19Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl7Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl7Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl7Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl7Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl7Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl7Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl7Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl7Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl7Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl7Zu_3 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,54 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl7Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl7Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl18Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl8Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl8Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl8Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl8Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl8Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl8Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl8Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl8Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl8Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl8Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl8Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl8Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl17Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl9Zu_1 As System.Windows.Forms.Label
+End Class

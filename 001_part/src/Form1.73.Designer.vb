@@ -1,0 +1,54 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl16Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl16Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl20Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl10Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl10Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl10Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl10Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl10Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl10Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl10Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl10Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl10Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl10Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl10Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl10Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Tai_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Kate_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Tai_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Tai_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Zu_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Kate_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Kate_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Kate_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Zu_3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Zu_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl11Zu_1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl14Tai_2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl14Tai_4 As System.Windows.Forms.Label
+End Class
