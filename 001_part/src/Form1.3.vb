@@ -43,7 +43,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '必要なファイル・フォルダが存在するか否かのチェック
         Try
             Load_FileAndFolder("前期")
