@@ -79,7 +79,7 @@ Partial Public Class Form1
         ' The term is recorded before loading, so a later save writes back to the same term that
         ' was read.
         ZenkiKouki = 1
-        Gak_Nin.Text = "低学年用"
+        GAKUNENSET("低学年用")
         Dim File_Name As String = "低学年.xls"
         Dim Sheets_Name As String = "低学年"
         Excel_DataLoad("前期", Sheets_Name, File_Name)
@@ -87,7 +87,7 @@ Partial Public Class Form1
     End Sub
     Private Sub 前期3年生ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenu_ZenkiTyugaku3.Click
         ZenkiKouki = 1
-        Gak_Nin.Text = "3年生用"
+        GAKUNENSET("3年生用")
         Dim File_Name As String = "3年生.xls"
         Dim Sheets_Name As String = "3年生"
         Excel_DataLoad("前期", Sheets_Name, File_Name)
@@ -95,7 +95,7 @@ Partial Public Class Form1
     End Sub
     Private Sub 前期4年生ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenu_ZenkiTyugaku4.Click
         ZenkiKouki = 1
-        Gak_Nin.Text = "4年生用"
+        GAKUNENSET("4年生用")
         Dim File_Name As String = "4年生.xls"
         Dim Sheets_Name As String = "4年生"
         Excel_DataLoad("前期", Sheets_Name, File_Name)
@@ -103,7 +103,7 @@ Partial Public Class Form1
     End Sub
     Private Sub 前期高学年ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenu_ZenkiKougaku.Click
         ZenkiKouki = 1
-        Gak_Nin.Text = "高学年用"
+        GAKUNENSET("高学年用")
         Dim File_Name As String = "高学年.xls"
         Dim Sheets_Name As String = "高学年"
         Excel_DataLoad("前期", Sheets_Name, File_Name)
@@ -111,7 +111,7 @@ Partial Public Class Form1
     End Sub
     Private Sub ToolStripMenu_KoukiTeigaku_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenu_KoukiTeigaku.Click
         ZenkiKouki = 2
-        Gak_Nin.Text = "低学年用"
+        GAKUNENSET("低学年用")
         Dim File_Name As String = "低学年.xls"
         Dim Sheets_Name As String = "低学年"
         Excel_DataLoad("後期", Sheets_Name, File_Name)
@@ -119,7 +119,7 @@ Partial Public Class Form1
     End Sub
     Private Sub ToolStripMenu_KoukiChugaku3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenu_KoukiChugaku3.Click
         ZenkiKouki = 2
-        Gak_Nin.Text = "3年生用"
+        GAKUNENSET("3年生用")
         Dim File_Name As String = "3年生.xls"
         Dim Sheets_Name As String = "3年生"
         Excel_DataLoad("後期", Sheets_Name, File_Name)
@@ -127,7 +127,7 @@ Partial Public Class Form1
     End Sub
     Private Sub ToolStripMenu_KoukiChugaku4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenu_KoukiChugaku4.Click
         ZenkiKouki = 2
-        Gak_Nin.Text = "4年生用"
+        GAKUNENSET("4年生用")
         Dim File_Name As String = "4年生.xls"
         Dim Sheets_Name As String = "4年生"
         Excel_DataLoad("後期", Sheets_Name, File_Name)
@@ -135,7 +135,7 @@ Partial Public Class Form1
     End Sub
     Private Sub ToolStripMenu_KoukiKougaku_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenu_KoukiKougaku.Click
         ZenkiKouki = 2
-        Gak_Nin.Text = "高学年用"
+        GAKUNENSET("高学年用")
         Dim File_Name As String = "高学年.xls"
         Dim Sheets_Name As String = "高学年"
         Excel_DataLoad("後期", Sheets_Name, File_Name)
