@@ -26,7 +26,8 @@ Public Class Form1
     Private CurrentPage As Integer = 0 'Page
     Private SeitoNum As Integer = 0 '生徒人数
     ''' <summary>
-    ''' Rank printed on the cards; PrintPage restarts it at 1 on a 女 to 男 change.
+    ''' Rank printed on the cards; PrintPage restarts it at 1 on a 女 to 男 change, and it is reset with
+    ''' CurrentPage and SeitoNum at each job's start and end.
     ''' </summary>
     Private JyunDanJyo As Integer = 0 '順位
 #End Region
@@ -1095,6 +1096,7 @@ Error_Exit_Read:
                 e.HasMorePages = False
                 CurrentPage = 0
                 SeitoNum = 0
+                JyunDanJyo = 0
                 Exit Sub
             End If
             '表２
@@ -1179,6 +1181,7 @@ Error_Exit_Read:
                 e.HasMorePages = False
                 CurrentPage = 0
                 SeitoNum = 0
+                JyunDanJyo = 0
                 Exit Sub
             End If
             '表３
@@ -1263,6 +1266,7 @@ Error_Exit_Read:
                 e.HasMorePages = False
                 CurrentPage = 0
                 SeitoNum = 0
+                JyunDanJyo = 0
                 Exit Sub
             End If
             '表４
@@ -1337,6 +1341,7 @@ Error_Exit_Read:
                 e.HasMorePages = False
                 CurrentPage = 0
                 SeitoNum = 0
+                JyunDanJyo = 0
             End If
         Else
             ' Reached only when SeitoNum exceeds the row count, for example with an empty grid,
@@ -1344,6 +1349,7 @@ Error_Exit_Read:
             e.HasMorePages = False
             CurrentPage = 0
             SeitoNum = 0
+            JyunDanJyo = 0
         End If
     End Sub
     ''' <summary>
@@ -1359,6 +1365,7 @@ Error_Exit_Read:
         ' Every job starts at the first row, even if an earlier job ended early.
         CurrentPage = 0
         SeitoNum = 0
+        JyunDanJyo = 0
 
         PrintDocument1.DocumentName = App_Name
         ' Four cards of 2.5 inches need 10 inches of width, which is more than a portrait A4 sheet
