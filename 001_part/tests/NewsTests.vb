@@ -1,0 +1,72 @@
+' The news button (WebGoBtn) and the URL link through 001's Form1. The news server's stand-in,
+' stubs/news served by python3's http.server, is started here as a child on a free loopback port;
+' http_proxy points this process's WebClient at it (set before the first web request).
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Reflection
+Imports 一覧表作成アプリケーション
+
+Public Module NewsTests
+    Private Port As Integer
+
+    Private Function Started() As Form1
+        If Port = 0 Then
+            Dim L As New TcpListener(IPAddress.Loopback, 0)
+            L.Start() : Port = CType(L.LocalEndpoint, IPEndPoint).Port : L.Stop()
+            Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & Port)
+        End If
+        File.Delete(Path.Combine(Application.StartupPath, "個人設定.seia"))
+        Dim F As New Form1
+        UnderTest = F
+        F.Show()
+        F.TabControl1.SelectedTab = F.Tab5_HP
+        Return F
+    End Function
+
+    Private Function LogLines() As String()
+        Dim P As String = Path.Combine(Application.StartupPath, "Log.txt")
+        Return If(File.Exists(P), File.ReadAllLines(P), New String() {})
+    End Function
+
+    Sub NewsFromStandIn()
+        Dim F As Form1 = Started()
+        Dim Dir As String = Path.GetFullPath(Path.Combine(Application.StartupPath, "../../../../../stubs/news"))
+        Dim Server As Process = Process.Start(New ProcessStartInfo("python3", "-m http.server " & Port & " --bind 127.0.0.1 --directory " & Dir) With {.UseShellExecute = False})
+        Try
+            For i As Integer = 1 To 50
+                Try
+                    Using C As New TcpClient("127.0.0.1", Port)
+                    End Using
+                    Exit For
+                Catch ex As SocketException
+                    Threading.Thread.Sleep(100)
+                End Try
+            Next
+            F.WebGoBtn.PerformClick()
+        Finally
+            Server.Kill()
+        End Try
+        Check(F.News.Lines.Length >= 3, "three lines in News")
+        Check(F.News.Lines(1).EndsWith("一覧表作成アプリの最新版を公開しました。"), "a Japanese news line: " & F.News.Lines(1))
+    End Sub
+
+    Sub NewsServerDown()
+        Dim F As Form1 = Started()
+        Dim Before As Integer = LogLines().Length
+        Answer(DialogResult.OK)
+        F.WebGoBtn.PerformClick()
+        Check(Saw("インターネットへの接続を確認してください"), "the program's message")
+        Check(LogLines().Length = Before + 1 AndAlso LogLines().Last().Contains("Web Error:"), "Log.txt line")
+    End Sub
+
+    ' Mono hands the URL to xdg-open, gnome-open or kfmclient and throws when none is there or
+    ' it fails (no browser): the link logs that, and the program stays.
+    Sub UrlLinkWithoutBrowser()
+        Dim F As Form1 = Started()
+        Dim Before As Integer = LogLines().Length
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(F.TxtBox_URL, {New LinkLabelLinkClickedEventArgs(F.TxtBox_URL.Links(0))})
+        Check(F.TxtBox_URL.LinkVisited, "link visited")
+        Check(LogLines().Length = Before + 1 AndAlso LogLines().Last().Contains("Web Error:"), "Log.txt line")
+    End Sub
+End Module
