@@ -1,5 +1,7 @@
 ' Shared test helper for both programs' test exes: runs the registered test Subs on the STA
 ' thread and answers the modal boxes they raise from a queue of planned answers.
+Imports System.Collections.Generic
+Imports System.Linq
 Imports System.Reflection
 Imports System.Windows.Forms
 
