@@ -1377,6 +1377,8 @@ Error_Exit_Read:
         PrintPreviewDialog1.ShowDialog()
         '印刷ダイアログを表示する
         If PrintDialog1.ShowDialog() = DialogResult.OK Then
+            ' Mono's preview leaves its preview controller on the document; print to the printer.
+            PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
             PrintDocument1.Print()
         End If
 

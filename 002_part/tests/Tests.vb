@@ -161,16 +161,10 @@ Public Module Tests
                                      Pupil("女B", "女", "AAAAA"), Pupil("女C", "女"), Pupil("男C", "男"), Pupil("男D", "男"),
                                      Pupil("女D", "女", "CCCBB"), Pupil("男E", "男", "AAAAA")))
         Dim Rank As FieldInfo = GetType(Form1).GetField("JyunDanJyo", BindingFlags.Instance Or BindingFlags.NonPublic)
-        Dim Jobs As New List(Of String), Printing As Boolean
-        AddHandler F.PrintDocument1.BeginPrint, Sub(s, e) Jobs.Add(If(Printing, "print:", "preview:"))
+        Dim Jobs As New List(Of String)
+        AddHandler F.PrintDocument1.BeginPrint, Sub(s, e) Jobs.Add(If(TypeOf F.PrintDocument1.PrintController Is StandardPrintController, "print:", "preview:"))
         AddHandler F.PrintDocument1.PrintPage, Sub(s, e) Jobs(Jobs.Count - 1) &= Rank.GetValue(F) & " "
-        ' Mono's preview leaves its preview controller on the document; the print goes to the
-        ' printer only with a printing controller put back.
-        Answer(DialogResult.OK) : Answer(DialogResult.Cancel)
-        Answer(DialogResult.OK, Before:=Sub()
-                                        F.PrintDocument1.PrintController = New StandardPrintController
-                                        Printing = True
-                                    End Sub)
+        Answer(DialogResult.OK) : Answer(DialogResult.Cancel) : Answer(DialogResult.OK)
         F.Btn_Class.PerformClick()
         Dim Order As String = ""
         For Each R As DataGridViewRow In F.DataGridView1.Rows
