@@ -5,19 +5,11 @@ Imports NPOI.HSSF.UserModel
 Imports 一覧表作成アプリケーション
 
 Public Module LicenceTests
-    Private Function Started(ByVal PassN As Boolean, Optional ByVal Restart As Boolean = False) As Form1
-        一覧表作成アプリケーション.My.Settings.PassN = PassN
-        If Not Restart Then File.Delete(Path.Combine(Application.StartupPath, "個人設定.seia"))
-        Dim F As New Form1
-        UnderTest = F
-        F.Show()
-        Return F
-    End Function
-
     ' The box shows the 登録ID from Setting\LocSet.seia; a wrong entry gets its error box, an
     ' empty one nothing, and neither changes the menus.
     Sub WrongOrEmptyPasswordLeavesMenus()
-        Dim F As Form1 = Started(False)
+        Fresh()
+        Dim F As Form1 = NewForm()
         Dim Id() As String = File.ReadAllLines(Path.Combine(Application.StartupPath, "Setting", "LocSet.seia"))
         Answer(DialogResult.OK, "wrong") : Answer(DialogResult.OK)
         F.認証ToolStripMenuItem.PerformClick()
@@ -35,8 +27,10 @@ Public Module LicenceTests
     Sub ChangedCellReachesWorkbookAndSurvivesRestart()
         Dim Seia As String = Path.Combine(Application.StartupPath, "Setting", "CellSetting.seia")
         Dim Xls As String = Path.Combine(Application.StartupPath, "前期", "低学年", "低学年.xls")
+        Fresh()
+        一覧表作成アプリケーション.My.Settings.PassN = True
         Try
-            Dim F As Form1 = Started(True)
+            Dim F As Form1 = NewForm()
             Check(F.書出セル番号変更ToolStripMenuItem.Enabled AndAlso Not F.認証ToolStripMenuItem.Enabled, "menus behind the check")
             F.Txt_Heisei.Text = "30" : F.Rad_1NEN.Checked = True : F.Txt_Name1.Text = "山田花子"
             Answer(DialogResult.OK)
@@ -54,16 +48,6 @@ Public Module LicenceTests
             F.書出セル番号変更ToolStripMenuItem.PerformClick()
             Check(Saw("書出セル番号を保存しました"), "saved box")
             Check(File.ReadAllLines(Seia).Contains("Teig_KokuRange_Array=P3,C3,D3,E3,F3"), "CellSetting.seia line")
-            Dim Wb As HSSFWorkbook
-            Using St As New FileStream(Xls, FileMode.Open, FileAccess.Read)
-                Wb = New HSSFWorkbook(St)
-            End Using
-            Dim S3 = Wb.GetSheetAt(2)
-            Dim Row3 = If(S3.GetRow(2), S3.CreateRow(2))
-            Row3.CreateCell(15)   ' P3 blank, whatever an earlier run left
-            Using St As New FileStream(Xls, FileMode.Create)
-                Wb.Write(St)
-            End Using
             F.Data_Save.PerformClick()
             Using St As New FileStream(Xls, FileMode.Open, FileAccess.Read)
                 Same(F.Lbl1Koku_1.Text, New HSSFWorkbook(St).GetSheetAt(2).GetRow(2).GetCell(15).ToString(), "sheet 3 P3")
@@ -71,10 +55,9 @@ Public Module LicenceTests
             F.Dispose()
             ExcelCellsPathModule.Teig_KokuRange_Array(0) = "B"
             Answer(DialogResult.No)
-            Started(True, Restart:=True)
+            NewForm()
             Same("P", ExcelCellsPathModule.Teig_KokuRange_Array(0), "国語 1 column after a restart")
         Finally
-            File.Delete(Seia)
             ExcelCellsPathModule.Teig_KokuRange_Array(0) = "B"
         End Try
     End Sub

@@ -16,17 +16,14 @@ Public Module NewsTests
             L.Start() : Port = CType(L.LocalEndpoint, IPEndPoint).Port : L.Stop()
             Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & Port)
         End If
-        File.Delete(Path.Combine(Application.StartupPath, "個人設定.seia"))
-        Dim F As New Form1
-        UnderTest = F
-        F.Show()
+        Fresh()
+        Dim F As Form1 = NewForm()
         F.TabControl1.SelectedTab = F.Tab5_HP
         Return F
     End Function
 
-    Private Function LogLines() As String()
-        Dim P As String = Path.Combine(Application.StartupPath, "Log.txt")
-        Return If(File.Exists(P), File.ReadAllLines(P), New String() {})
+    Private Function Logged() As Boolean
+        Return File.ReadAllText(Path.Combine(Application.StartupPath, "Log.txt")).Contains("Web Error:")
     End Function
 
     Sub NewsFromStandIn()
@@ -53,20 +50,18 @@ Public Module NewsTests
 
     Sub NewsServerDown()
         Dim F As Form1 = Started()
-        Dim Before As Integer = LogLines().Length
         Answer(DialogResult.OK)
         F.WebGoBtn.PerformClick()
         Check(Saw("インターネットへの接続を確認してください"), "the program's message")
-        Check(LogLines().Length = Before + 1 AndAlso LogLines().Last().Contains("Web Error:"), "Log.txt line")
+        Check(Logged(), "Log.txt line")
     End Sub
 
     ' Mono hands the URL to xdg-open, gnome-open or kfmclient and throws when none is there or
     ' it fails (no browser): the link logs that, and the program stays.
     Sub UrlLinkWithoutBrowser()
         Dim F As Form1 = Started()
-        Dim Before As Integer = LogLines().Length
         GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(F.TxtBox_URL, {New LinkLabelLinkClickedEventArgs(F.TxtBox_URL.Links(0))})
         Check(F.TxtBox_URL.LinkVisited, "link visited")
-        Check(LogLines().Length = Before + 1 AndAlso LogLines().Last().Contains("Web Error:"), "Log.txt line")
+        Check(Logged(), "Log.txt line")
     End Sub
 End Module

@@ -14,6 +14,8 @@ Public Module Tests
             Next
         End If
         Return TestKit.Run(AddressOf MissingWorkbook,
+                           AddressOf LicenceTests.WrongOrEmptyPasswordLeavesMenus, AddressOf LicenceTests.ChangedCellReachesWorkbookAndSurvivesRestart,
+                           AddressOf NewsTests.NewsFromStandIn, AddressOf NewsTests.NewsServerDown, AddressOf NewsTests.UrlLinkWithoutBrowser,
                            AddressOf Start)
     End Function
 
