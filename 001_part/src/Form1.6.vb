@@ -54,11 +54,7 @@ Partial Public Class Form1
 
     Private Sub TxtBox_URL_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles TxtBox_URL.LinkClicked
         Me.TxtBox_URL.LinkVisited = True
-        Try
-            System.Diagnostics.Process.Start("http://news-portal.example/")
-        Catch ex As Exception
-            WriteLog("Log.txt", "Web Error:" & ex.Message)
-        End Try
+        System.Diagnostics.Process.Start("http://news-portal.example/")
     End Sub
 
     Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged

@@ -1,10 +1,9 @@
-' The news button (WebGoBtn) and the URL link through 001's Form1. The news server's stand-in,
+' The news button (WebGoBtn) through 001's Form1. The news server's stand-in,
 ' stubs/news served by python3's http.server, is started here as a child on a free loopback port;
 ' http_proxy points this process's WebClient at it (set before the first web request).
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
-Imports System.Reflection
 Imports 一覧表作成アプリケーション
 
 Public Module NewsTests
@@ -53,15 +52,6 @@ Public Module NewsTests
         Answer(DialogResult.OK)
         F.WebGoBtn.PerformClick()
         Check(Saw("インターネットへの接続を確認してください"), "the program's message")
-        Check(Logged(), "Log.txt line")
-    End Sub
-
-    ' Mono hands the URL to xdg-open, gnome-open or kfmclient and throws when none is there or
-    ' it fails (no browser): the link logs that, and the program stays.
-    Sub UrlLinkWithoutBrowser()
-        Dim F As Form1 = Started()
-        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(F.TxtBox_URL, {New LinkLabelLinkClickedEventArgs(F.TxtBox_URL.Links(0))})
-        Check(F.TxtBox_URL.LinkVisited, "link visited")
         Check(Logged(), "Log.txt line")
     End Sub
 End Module

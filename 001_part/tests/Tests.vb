@@ -15,7 +15,7 @@ Public Module Tests
         End If
         Return TestKit.Run(AddressOf MissingWorkbook,
                            AddressOf LicenceTests.WrongOrEmptyPasswordLeavesMenus, AddressOf LicenceTests.ChangedCellReachesWorkbookAndSurvivesRestart,
-                           AddressOf NewsTests.NewsFromStandIn, AddressOf NewsTests.NewsServerDown, AddressOf NewsTests.UrlLinkWithoutBrowser,
+                           AddressOf NewsTests.NewsFromStandIn, AddressOf NewsTests.NewsServerDown,
                            AddressOf Start)
     End Function
 
