@@ -355,14 +355,15 @@ Partial Public Class Form1
             Dim ZenkiKouki_GakkiNameOffLoad As String
             Dim Zone As Integer = TeiChuKouHantei()
 
-            ' ZenkiKouki 3 loads the 前期 workbook of the current band and then calls Kimatsu with
-            ' the same folder and file. It exits before the balloon tip, so this path shows no
+            ' ZenkiKouki 3 loads the 前期 workbook of the current band with Excel_DataLoad_Kimatsu,
+            ' as Btn_Setting does, so ZenkiKouki stays 3, and then calls Kimatsu with the same
+            ' folder and file. It exits before the balloon tip, so this path shows no
             ' notification. For 1 or 2, GakkiFolderHantei gives the semester folder, and any other
             ' value throws inside it and reaches the Catch below.
             If ZenkiKouki <> 3 Then
                 ZenkiKouki_GakkiNameOffLoad = GakkiFolderHantei()
             ElseIf ZenkiKouki = 3 Then
-                Excel_DataLoad("前期", Exl_Folder, Exl_File)
+                Excel_DataLoad_Kimatsu("前期", Exl_Folder, Exl_File)
                 WriteLog("Log.txt", "前期" & Gak_Nin.Text & "期末データ読込")
                 Kimatsu(Exl_Folder, Exl_File)
                 WriteLog("Log.txt", "後期" & Gak_Nin.Text & "期末データ読込")
