@@ -16,6 +16,7 @@ Public Module Tests
         Return TestKit.Run(AddressOf MissingWorkbook,
                            AddressOf LicenceTests.WrongOrEmptyPasswordLeavesMenus, AddressOf LicenceTests.ChangedCellReachesWorkbookAndSurvivesRestart,
                            AddressOf NewsTests.NewsFromStandIn, AddressOf NewsTests.NewsServerDown,
+                           AddressOf YearEndTests.YearEndCompare, AddressOf YearEndTests.YearEndSaveAfterLoad,
                            AddressOf Start)
     End Function
 
