@@ -9,13 +9,6 @@ Imports NPOI.SS.Util
 Imports 一覧表作成アプリケーション
 
 Public Module TermJobsTests
-    Public ReadOnly All() As Action = {AddressOf SetupWritesWorkbook, AddressOf SetupCopiesAttendance,
-        AddressOf RatingCycles, AddressOf SaveClearLoadRoundTrip, AddressOf SaveMenuLowBandPageSet,
-        AddressOf SaveMenuNeedsTerm, AddressOf StartQuestionLoads, AddressOf BandMenuLoadsAndEnables,
-        AddressOf PartialClear, AddressOf SettingClearResets, AddressOf BandControls,
-        AddressOf ExcelVisibleMenu, AddressOf VersionAndExit, AddressOf NameEnterTabAndWheel,
-        AddressOf CsvMessage}
-
     ' Raises a control's own event as a user's act would.
     Private Sub Raise(ByVal C As Control, ByVal Method As String, ByVal E As EventArgs, Optional ByVal Times As Integer = 1)
         For i As Integer = 1 To Times

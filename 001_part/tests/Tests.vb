@@ -17,6 +17,11 @@ Public Module Tests
                            AddressOf LicenceTests.WrongOrEmptyPasswordLeavesMenus, AddressOf LicenceTests.ChangedCellReachesWorkbookAndSurvivesRestart,
                            AddressOf NewsTests.NewsFromStandIn, AddressOf NewsTests.NewsServerDown,
                            AddressOf YearEndTests.YearEndCompare, AddressOf YearEndTests.YearEndSaveAfterLoad,
+                           AddressOf TermJobsTests.SetupWritesWorkbook, AddressOf TermJobsTests.SetupCopiesAttendance, AddressOf TermJobsTests.RatingCycles,
+                           AddressOf TermJobsTests.SaveClearLoadRoundTrip, AddressOf TermJobsTests.SaveMenuLowBandPageSet, AddressOf TermJobsTests.SaveMenuNeedsTerm,
+                           AddressOf TermJobsTests.StartQuestionLoads, AddressOf TermJobsTests.BandMenuLoadsAndEnables, AddressOf TermJobsTests.PartialClear,
+                           AddressOf TermJobsTests.SettingClearResets, AddressOf TermJobsTests.BandControls, AddressOf TermJobsTests.ExcelVisibleMenu,
+                           AddressOf TermJobsTests.VersionAndExit, AddressOf TermJobsTests.NameEnterTabAndWheel, AddressOf TermJobsTests.CsvMessage,
                            AddressOf Start)
     End Function
 
