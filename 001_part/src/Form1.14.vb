@@ -130,6 +130,7 @@ Partial Public Class Form1
         Else
             Exl_Visible = False
         End If
+        My.Settings.ExlAppVisible = Exl_Visible
     End Sub
 
     ''' <summary>

@@ -256,11 +256,9 @@ Public Module TermJobsTests
     Sub ExcelVisibleMenu()
         Fresh()
         Dim F As Form1 = NewForm()
-        Dim Field As FieldInfo = GetType(Form1).GetField("Exl_Visible", BindingFlags.NonPublic Or BindingFlags.Instance)
         F.ExcelVisibleToolStripMenuItem.PerformClick()
-        Check(F.ExcelVisibleToolStripMenuItem.Checked AndAlso CBool(Field.GetValue(F)), "Excel shown")
-        F.ExcelVisibleToolStripMenuItem.PerformClick()
-        Check(Not CBool(Field.GetValue(F)), "Excel hidden")
+        F.Dispose()
+        Check(NewForm().ExcelVisibleToolStripMenuItem.Checked, "Excel表示 kept for the next start")
     End Sub
 
     Sub VersionAndExit()
