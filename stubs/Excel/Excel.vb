@@ -170,55 +170,37 @@ Namespace Microsoft.Office.Interop.Excel
         ' Recorded only, for this sheet object.
         Public Property Zoom As Object
 
-        Public Property TopMargin As Double
-            Get
-                Return Sheet.GetMargin(MarginType.TopMargin) * 72
-            End Get
+        Public WriteOnly Property TopMargin As Double
             Set(ByVal Points As Double)
                 Sheet.SetMargin(MarginType.TopMargin, Points / 72)
             End Set
         End Property
 
-        Public Property BottomMargin As Double
-            Get
-                Return Sheet.GetMargin(MarginType.BottomMargin) * 72
-            End Get
+        Public WriteOnly Property BottomMargin As Double
             Set(ByVal Points As Double)
                 Sheet.SetMargin(MarginType.BottomMargin, Points / 72)
             End Set
         End Property
 
-        Public Property LeftMargin As Double
-            Get
-                Return Sheet.GetMargin(MarginType.LeftMargin) * 72
-            End Get
+        Public WriteOnly Property LeftMargin As Double
             Set(ByVal Points As Double)
                 Sheet.SetMargin(MarginType.LeftMargin, Points / 72)
             End Set
         End Property
 
-        Public Property RightMargin As Double
-            Get
-                Return Sheet.GetMargin(MarginType.RightMargin) * 72
-            End Get
+        Public WriteOnly Property RightMargin As Double
             Set(ByVal Points As Double)
                 Sheet.SetMargin(MarginType.RightMargin, Points / 72)
             End Set
         End Property
 
-        Public Property HeaderMargin As Double
-            Get
-                Return Sheet.GetMargin(MarginType.HeaderMargin) * 72
-            End Get
+        Public WriteOnly Property HeaderMargin As Double
             Set(ByVal Points As Double)
                 Sheet.SetMargin(MarginType.HeaderMargin, Points / 72)
             End Set
         End Property
 
-        Public Property FooterMargin As Double
-            Get
-                Return Sheet.GetMargin(MarginType.FooterMargin) * 72
-            End Get
+        Public WriteOnly Property FooterMargin As Double
             Set(ByVal Points As Double)
                 Sheet.SetMargin(MarginType.FooterMargin, Points / 72)
             End Set
