@@ -16,7 +16,7 @@ Public Module TermJobsTests
         Next
     End Sub
 
-    Private Sub Dbl(ByVal L As Control, Optional ByVal Times As Integer = 1)
+    Friend Sub Dbl(ByVal L As Control, Optional ByVal Times As Integer = 1)
         Raise(L, "OnDoubleClick", EventArgs.Empty, Times)
     End Sub
 
@@ -25,7 +25,7 @@ Public Module TermJobsTests
     End Function
 
     ' The cells' texts at the given addresses of one sheet (1-based), joined by "|".
-    Private Function Cells(ByVal File As String, ByVal Sheet As Integer, ByVal ParamArray Addrs() As String) As String
+    Friend Function Cells(ByVal File As String, ByVal Sheet As Integer, ByVal ParamArray Addrs() As String) As String
         Dim Wb As HSSFWorkbook
         Using St As New FileStream(File, FileMode.Open, FileAccess.Read)
             Wb = New HSSFWorkbook(St)

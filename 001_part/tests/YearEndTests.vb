@@ -2,27 +2,14 @@
 Imports System.Drawing
 Imports System.IO
 Imports System.Linq
-Imports System.Reflection
-Imports NPOI.HSSF.UserModel
 Imports 一覧表作成アプリケーション
 
 Public Module YearEndTests
     Private ReadOnly Zenki As String = Path.Combine(Application.StartupPath, "前期\低学年\低学年.xls")
     Private ReadOnly Nenmatsu As String = Path.Combine(Application.StartupPath, "学年末データ.xls")
 
-    Private Sub Dbl(ByVal F As Form1, ByVal Name As String)
-        Dim L As Control = F.Controls.Find(Name, True)(0)
-        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(L, {EventArgs.Empty})
-    End Sub
-
     Private Function Lbl(ByVal F As Form1, ByVal Name As String) As Label
         Return CType(F.Controls.Find(Name, True)(0), Label)
-    End Function
-
-    Private Function Cell(ByVal Book As String, ByVal Row As Integer, ByVal Col As Integer) As String
-        Using St As New FileStream(Book, FileMode.Open, FileAccess.Read)
-            Return CStr(New HSSFWorkbook(St).GetSheetAt(0).GetRow(Row - 1).GetCell(Col - 1).StringCellValue)
-        End Using
     End Function
 
     ' A 2nd-grade class of three, set up and written for 前期 and then 後期 through 設定 and 書出.
@@ -36,12 +23,12 @@ Public Module YearEndTests
         F.Rad_Zenki.Checked = True
         Answer(DialogResult.OK)
         F.Btn_Setting.PerformClick()
-        Dbl(F, "Lbl1Koku_1") : Dbl(F, "Lbl2San_2") : Dbl(F, "Lbl2San_2") : Dbl(F, "Lbl1Kou_1")
+        Dbl(F.Lbl1Koku_1) : Dbl(F.Lbl2San_2) : Dbl(F.Lbl2San_2) : Dbl(F.Lbl1Kou_1)
         F.Data_Save.PerformClick()
         F.Rad_Kouki.Checked = True
         Answer(DialogResult.OK)
         F.Btn_Setting.PerformClick()
-        Dbl(F, "Lbl2San_2") : Dbl(F, "Lbl1Kou_1") : Dbl(F, "Lbl3Sei_1")
+        Dbl(F.Lbl2San_2) : Dbl(F.Lbl1Kou_1) : Dbl(F.Lbl3Sei_1)
         F.Data_Save.PerformClick()
         F.Rad_Kimatsu.Checked = True
         Answer(DialogResult.OK)
@@ -59,9 +46,9 @@ Public Module YearEndTests
             Check(L.Enabled AndAlso L.ForeColor = Color.Red, Shown(0) & " red")
             Same(Shown(1) & "/" & Shown(2), L.Text & "/" & CStr(L.Tag), Shown(0) & " Text/Tag")
         Next
-        Dbl(F, "Lbl2San_2")
+        Dbl(F.Lbl2San_2)
         Same("B/C", Lbl(F, "Lbl2San_2").Text & "/" & CStr(Lbl(F, "Lbl2San_2").Tag), "after double-click")
-        Same("学年末", Cell(Nenmatsu, 1, 2), "学年末データ B1")
+        Same("学年末", Cells(Nenmatsu, 1, "B1"), "学年末データ B1")
     End Sub
 
     ' 読込 in year-end mode keeps the mode: 書出 writes the chosen marks into 学年末データ.xls and
@@ -70,11 +57,11 @@ Public Module YearEndTests
         Dim F As Form1 = YearEnd()
         Dim Before As Byte() = File.ReadAllBytes(Zenki)
         F.Data_Load.PerformClick()
-        Dbl(F, "Lbl3Sei_1")
+        Dbl(F.Lbl3Sei_1)
         Answer(DialogResult.OK)
         F.Data_Save.PerformClick()
         Check(Saw("学年末データ書き込みが完了しました"), "year-end save done")
-        Same("A C A", Cell(Nenmatsu, 4, 3) & " " & Cell(Nenmatsu, 5, 13) & " " & Cell(Nenmatsu, 6, 20), "学年末データ 国語1, 算数2, 生活1")
+        Same("A C A", Cells(Nenmatsu, 1, "C4") & " " & Cells(Nenmatsu, 1, "M5") & " " & Cells(Nenmatsu, 1, "T6"), "学年末データ 国語1, 算数2, 生活1")
         Check(Before.SequenceEqual(File.ReadAllBytes(Zenki)), "前期 workbook unchanged")
     End Sub
 End Module
