@@ -230,8 +230,9 @@ Module ExcelCellsPathModule
         Return Lines
     End Function
 
-    ''' <summary>「名前=セル」の行を各項目に設定する。セルが正しくなければ例外。</summary>
+    ''' <summary>「名前=セル」の行を各項目に設定する。正しくない行があれば例外とし、どの項目も変えない。</summary>
     Private Sub CellSetting_Apply(ByVal Lines As IEnumerable(Of String))
+        Dim Values As New Dictionary(Of FieldInfo, Object)
         For Each Line As String In Lines
             Dim Pos As Integer = Line.IndexOf("="c)
             If Pos < 0 Then Continue For
@@ -246,11 +247,14 @@ Module ExcelCellsPathModule
             Next
             If Field.FieldType Is GetType(String) Then
                 If Arr.Count <> 2 Then Throw New ApplicationException("セル番号が正しくありません：" & Line)
-                Field.SetValue(Nothing, Arr(0) & Arr(1))
+                Values(Field) = Arr(0) & Arr(1)
             Else
                 If Arr.Count <> CType(Field.GetValue(Nothing), String()).Length Then Throw New ApplicationException("セルの数が違います：" & Line)
-                Field.SetValue(Nothing, Arr.ToArray)
+                Values(Field) = Arr.ToArray
             End If
+        Next
+        For Each Pair As KeyValuePair(Of FieldInfo, Object) In Values
+            Pair.Key.SetValue(Nothing, Pair.Value)
         Next
     End Sub
 

@@ -61,4 +61,29 @@ Public Module LicenceTests
             ExcelCellsPathModule.Teig_KokuRange_Array(0) = "B"
         End Try
     End Sub
+
+    ' A save refused at a bad line (Teig_SanRange_Array emptied) keeps every address: the 国語 1
+    ' moved to J3 on the line above it is not in force, and the next データ書出 writes to B3.
+    Sub RefusedSaveChangesNothing()
+        Dim Xls As String = Path.Combine(Application.StartupPath, "前期", "低学年", "低学年.xls")
+        Fresh()
+        一覧表作成アプリケーション.My.Settings.PassN = True
+        Dim F As Form1 = NewForm()
+        F.Txt_Heisei.Text = "30" : F.Rad_1NEN.Checked = True : F.Txt_Name1.Text = "山田花子"
+        Answer(DialogResult.OK)
+        F.Btn_Setting.PerformClick()
+        Answer(DialogResult.None, Before:=Sub()
+                                              Dim R As RangeSetForm = Application.OpenForms.OfType(Of RangeSetForm)().First()
+                                              For Each Row As DataGridViewRow In R.DataGridView1.Rows
+                                                  If CStr(Row.Cells(0).Value) = "Teig_KokuRange_Array" Then Row.Cells(1).Value = "J3,C3,D3,E3,F3"
+                                                  If CStr(Row.Cells(0).Value) = "Teig_SanRange_Array" Then Row.Cells(1).Value = ""
+                                              Next
+                                              R.BeginInvoke(New Action(AddressOf R.Btn_Save.PerformClick))
+                                          End Sub)
+        Answer(DialogResult.OK) : Answer(DialogResult.Cancel)
+        F.書出セル番号変更ToolStripMenuItem.PerformClick()
+        Check(Saw("セル番号が正しくありません：Teig_SanRange_Array="), "refused-save box")
+        F.Data_Save.PerformClick()
+        Same(F.Lbl1Koku_1.Text & "|", TermJobsTests.Cells(Xls, 3, "B3", "J3"), "sheet 3 B3 and J3")
+    End Sub
 End Module
