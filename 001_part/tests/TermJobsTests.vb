@@ -139,6 +139,15 @@ Public Module TermJobsTests
         Same("30|山田先生|6|3|True|井上花子|女", F.Txt_Heisei.Text & "|" & F.TxtTannin.Text & "|" & CStr(F.GrRad_Gaknen.Tag) & "|" & F.Num_Kumi.Value & "|" & F.Rad_Kouki.Checked & "|" & F.Txt_Name2.Text & "|" & CStr(F.Com_DanJyo_N2.SelectedItem), "header and pupils loaded")
     End Sub
 
+    ' 設定 then データ読込 with no 書出 between: the shipped workbook gives the default B, which rates on.
+    Sub SetupThenLoadRates()
+        Dim F As Form1 = SetUp("4", True)
+        F.Data_Load.PerformClick()
+        Same("B", F.Lbl1Koku_1.Text, "国語1 loaded")
+        Dbl(F.Lbl1Koku_1)
+        Same("A", F.Lbl1Koku_1.Text, "国語1 after a double-click")
+    End Sub
+
     ' ファイル > 保存 on 低学年 前期 with 余白設定: no 社会 on sheet 2, 特活4 in D13, 1 cm margins.
     Sub SaveMenuLowBandPageSet()
         Dim F As Form1 = SetUp("1", False)

@@ -5,20 +5,15 @@ Imports 一覧表作成アプリケーション
 Public Module Tests
     <STAThread()>
     Public Function Main() As Integer
-        ' The term workbooks as built, put back before each test. Start runs the program's own
-        ' start, whose end shuts WinForms down: it stays last.
+        ' The term workbooks as shipped (copied to pristine\ by the build), put back before each
+        ' test. Start runs the program's own start, whose end shuts WinForms down: it stays last.
         Pristine = Path.Combine(Application.StartupPath, "pristine")
-        If Not Directory.Exists(Pristine) Then
-            For Each Term As String In {"前期", "後期"}
-                FileIO.FileSystem.CopyDirectory(Path.Combine(Application.StartupPath, Term), Path.Combine(Pristine, Term))
-            Next
-        End If
         Return TestKit.Run(AddressOf MissingWorkbook,
-                           AddressOf LicenceTests.WrongOrEmptyPasswordLeavesMenus, AddressOf LicenceTests.ChangedCellReachesWorkbookAndSurvivesRestart,
+                           AddressOf LicenceTests.WrongOrEmptyPasswordLeavesMenus, AddressOf LicenceTests.ChangedCellReachesWorkbookAndSurvivesRestart, AddressOf LicenceTests.RefusedSaveChangesNothing,
                            AddressOf NewsTests.NewsFromStandIn, AddressOf NewsTests.NewsServerDown,
                            AddressOf YearEndTests.YearEndCompare, AddressOf YearEndTests.YearEndSaveAfterLoad,
                            AddressOf TermJobsTests.SetupWritesWorkbook, AddressOf TermJobsTests.SetupCopiesAttendance, AddressOf TermJobsTests.RatingCycles,
-                           AddressOf TermJobsTests.SaveClearLoadRoundTrip, AddressOf TermJobsTests.SaveMenuLowBandPageSet, AddressOf TermJobsTests.SaveMenuNeedsTerm,
+                           AddressOf TermJobsTests.SaveClearLoadRoundTrip, AddressOf TermJobsTests.SetupThenLoadRates, AddressOf TermJobsTests.SaveMenuLowBandPageSet, AddressOf TermJobsTests.SaveMenuNeedsTerm,
                            AddressOf TermJobsTests.StartQuestionLoads, AddressOf TermJobsTests.BandMenuLoadsAndEnables, AddressOf TermJobsTests.PartialClear,
                            AddressOf TermJobsTests.SettingClearResets, AddressOf TermJobsTests.BandControls, AddressOf TermJobsTests.ExcelVisibleMenu,
                            AddressOf TermJobsTests.VersionAndExit, AddressOf TermJobsTests.NameEnterTabAndWheel, AddressOf TermJobsTests.CsvMessage,
