@@ -1,7 +1,6 @@
 ' 認証 and 書出セル番号変更 through 001's Form1. No test passes the check: the tests behind it
 ' start with My.Settings.PassN = True, the state a passed check leaves.
 Imports System.IO
-Imports NPOI.HSSF.UserModel
 Imports 一覧表作成アプリケーション
 
 Public Module LicenceTests
@@ -22,36 +21,46 @@ Public Module LicenceTests
         Check(Not 一覧表作成アプリケーション.My.Settings.PassN, "PassN still False")
     End Sub
 
+    ' A fresh start behind the check, with a 1年 class set up through 設定.
+    Private Function SetUpBehindCheck() As Form1
+        Fresh()
+        一覧表作成アプリケーション.My.Settings.PassN = True
+        Dim F As Form1 = NewForm()
+        F.Txt_Heisei.Text = "30" : F.Rad_1NEN.Checked = True : F.Txt_Name1.Text = "山田花子"
+        Answer(DialogResult.OK)
+        F.Btn_Setting.PerformClick()
+        Return F
+    End Function
+
+    ' Plans the edit in the next RangeSetForm: each "Name=Cells" line sets its row. The form is left
+    ' open (DialogResult.None) and 保存 is clicked from its own loop, so the kit can answer its box.
+    Private Sub PlanEdit(ByVal ParamArray Lines() As String)
+        Answer(DialogResult.None, Before:=Sub()
+                                              Dim R As RangeSetForm = Application.OpenForms.OfType(Of RangeSetForm)().First()
+                                              For Each Row As DataGridViewRow In R.DataGridView1.Rows
+                                                  For Each Line As String In Lines
+                                                      If Line.StartsWith(CStr(Row.Cells(0).Value) & "=") Then Row.Cells(1).Value = Line.Substring(Line.IndexOf("="c) + 1)
+                                                  Next
+                                              Next
+                                              R.BeginInvoke(New Action(AddressOf R.Btn_Save.PerformClick))
+                                          End Sub)
+    End Sub
+
     ' Behind the check: 国語 1 moved from B3 to P3 in RangeSetForm reaches pupil 1's sheet at the
     ' next データ書出 and is loaded again by the next start (which, after 設定, asks to load: No).
     Sub ChangedCellReachesWorkbookAndSurvivesRestart()
         Dim Seia As String = Path.Combine(Application.StartupPath, "Setting", "CellSetting.seia")
         Dim Xls As String = Path.Combine(Application.StartupPath, "前期", "低学年", "低学年.xls")
-        Fresh()
-        一覧表作成アプリケーション.My.Settings.PassN = True
         Try
-            Dim F As Form1 = NewForm()
+            Dim F As Form1 = SetUpBehindCheck()
             Check(F.書出セル番号変更ToolStripMenuItem.Enabled AndAlso Not F.認証ToolStripMenuItem.Enabled, "menus behind the check")
-            F.Txt_Heisei.Text = "30" : F.Rad_1NEN.Checked = True : F.Txt_Name1.Text = "山田花子"
-            Answer(DialogResult.OK)
-            F.Btn_Setting.PerformClick()
-            ' The edit is made in the open RangeSetForm (left open: DialogResult.None), and 保存 is
-            ' clicked from its own loop so that the kit can answer the box it shows.
-            Answer(DialogResult.None, Before:=Sub()
-                                                  Dim R As RangeSetForm = Application.OpenForms.OfType(Of RangeSetForm)().First()
-                                                  For Each Row As DataGridViewRow In R.DataGridView1.Rows
-                                                      If CStr(Row.Cells(0).Value) = "Teig_KokuRange_Array" Then Row.Cells(1).Value = "P3,C3,D3,E3,F3"
-                                                  Next
-                                                  R.BeginInvoke(New Action(AddressOf R.Btn_Save.PerformClick))
-                                              End Sub)
+            PlanEdit("Teig_KokuRange_Array=P3,C3,D3,E3,F3")
             Answer(DialogResult.OK)
             F.書出セル番号変更ToolStripMenuItem.PerformClick()
             Check(Saw("書出セル番号を保存しました"), "saved box")
             Check(File.ReadAllLines(Seia).Contains("Teig_KokuRange_Array=P3,C3,D3,E3,F3"), "CellSetting.seia line")
             F.Data_Save.PerformClick()
-            Using St As New FileStream(Xls, FileMode.Open, FileAccess.Read)
-                Same(F.Lbl1Koku_1.Text, New HSSFWorkbook(St).GetSheetAt(2).GetRow(2).GetCell(15).ToString(), "sheet 3 P3")
-            End Using
+            Same(F.Lbl1Koku_1.Text, TermJobsTests.Cells(Xls, 3, "P3"), "sheet 3 P3")
             F.Dispose()
             ExcelCellsPathModule.Teig_KokuRange_Array(0) = "B"
             Answer(DialogResult.No)
@@ -66,20 +75,8 @@ Public Module LicenceTests
     ' moved to J3 on the line above it is not in force, and the next データ書出 writes to B3.
     Sub RefusedSaveChangesNothing()
         Dim Xls As String = Path.Combine(Application.StartupPath, "前期", "低学年", "低学年.xls")
-        Fresh()
-        一覧表作成アプリケーション.My.Settings.PassN = True
-        Dim F As Form1 = NewForm()
-        F.Txt_Heisei.Text = "30" : F.Rad_1NEN.Checked = True : F.Txt_Name1.Text = "山田花子"
-        Answer(DialogResult.OK)
-        F.Btn_Setting.PerformClick()
-        Answer(DialogResult.None, Before:=Sub()
-                                              Dim R As RangeSetForm = Application.OpenForms.OfType(Of RangeSetForm)().First()
-                                              For Each Row As DataGridViewRow In R.DataGridView1.Rows
-                                                  If CStr(Row.Cells(0).Value) = "Teig_KokuRange_Array" Then Row.Cells(1).Value = "J3,C3,D3,E3,F3"
-                                                  If CStr(Row.Cells(0).Value) = "Teig_SanRange_Array" Then Row.Cells(1).Value = ""
-                                              Next
-                                              R.BeginInvoke(New Action(AddressOf R.Btn_Save.PerformClick))
-                                          End Sub)
+        Dim F As Form1 = SetUpBehindCheck()
+        PlanEdit("Teig_KokuRange_Array=J3,C3,D3,E3,F3", "Teig_SanRange_Array=")
         Answer(DialogResult.OK) : Answer(DialogResult.Cancel)
         F.書出セル番号変更ToolStripMenuItem.PerformClick()
         Check(Saw("セル番号が正しくありません：Teig_SanRange_Array="), "refused-save box")
