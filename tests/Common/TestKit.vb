@@ -57,6 +57,10 @@ Public Module TestKit
                 Err = If(Unplanned, ex.GetBaseException().Message)
             End Try
             If UnderTest IsNot Nothing Then UnderTest.Dispose() : UnderTest = Nothing
+            ' Mono runs the finalizers of the test's controls on a thread of its own; run them now,
+            ' between tests, and not while the next test drives the window system (Mono 6.8 corrupted
+            ' its heap and crashed now and then without this).
+            GC.Collect() : GC.WaitForPendingFinalizers()
             If Err Is Nothing Then
                 Passed += 1 : Console.WriteLine("PASS " & T.Method.Name)
             Else
