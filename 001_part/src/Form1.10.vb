@@ -24,18 +24,19 @@ Partial Public Class Form1
         ProgressBar1.Value = 5
         ProgressBar1.Refresh()
 
+        Dim ExcelApp As Excel.Application = Nothing
+        Dim ExcelBooks As Excel.Workbooks = Nothing
+        Dim ExcelBook As Excel.Workbook = Nothing
+        Dim ExcelSheet As Excel.Worksheet = Nothing
+        Dim DataRange As Excel.Range = Nothing
+        Dim CellRange As Excel.Range = Nothing
+
         Try
 
-            Dim ExcelApp As Excel.Application
-            Dim ExcelBooks As Excel.Workbooks
-            Dim ExcelBook As Excel.Workbook
-            Dim ExcelSheet As Excel.Worksheet
             ' Lookups below index this table by label name and use late-bound Text, Enabled, Tag
             ' and ForeColor.
             Dim Dic As Hashtable = CreateControlCollection(Me)
             Dim offset As Integer
-            Dim DataRange As Excel.Range
-            Dim CellRange As Excel.Range
 
             Dim FIL_Name As String
 
@@ -496,6 +497,21 @@ Partial Public Class Form1
         Catch ex As Exception
             ' Any failure, such as a missing file or label, shows a message and is logged, and the
             ' method then returns normally.
+            Try
+                If ExcelApp IsNot Nothing Then ExcelApp.DisplayAlerts = False
+                If ExcelBook IsNot Nothing Then ExcelBook.Close(False)
+            Catch
+            End Try
+            Try
+                If ExcelApp IsNot Nothing Then ExcelApp.Quit()
+            Catch
+            End Try
+            For Each ComObj As Object In New Object() {CellRange, DataRange, ExcelSheet, ExcelBook, ExcelBooks, ExcelApp}
+                Try
+                    If ComObj IsNot Nothing Then Call MRComObject(ComObj, False)
+                Catch
+                End Try
+            Next
             MsgBox("Error!" & vbCrLf & ex.Message, vbExclamation, "Error!")
             Call WriteLog("Log.txt", "読込エラー" & ex.Message)
 

@@ -49,7 +49,8 @@ Namespace Microsoft.Office.Interop.Excel
         End Sub
 
         ' Closing without Save discards what was written since the last Save.
-        Public Sub Close()
+        Public Sub Close(Optional ByVal SaveChanges As Boolean = False)
+            If SaveChanges Then Save()
         End Sub
     End Class
 
