@@ -13,6 +13,8 @@ Partial Public Class Form1
         Dim PrgBar As System.Windows.Forms.ProgressBar
 
         Dim ControlCollection As Hashtable
+        Dim objExcel As Excel.Application = Nothing
+        Dim objWorkbook As Excel.Workbook = Nothing
 
         '処理中の表示
         ProgressWindow = New ProgressWindow
@@ -40,10 +42,10 @@ Partial Public Class Form1
             End If
 
             'Excel COMオブジェクトの生成
-            Dim objExcel As Excel.Application = New Excel.Application
+            objExcel = New Excel.Application
 
             Dim objWorkbooks As Excel.Workbooks = objExcel.Workbooks
-            Dim objWorkbook As Excel.Workbook = objWorkbooks.Open(FSPath)
+            objWorkbook = objWorkbooks.Open(FSPath)
             ' Worksheets are indexed by position starting at 1, so reordering the sheets in the
             ' file changes which sheet receives the data.
             Dim objWorksheet As Excel.Worksheet = CType(objWorkbook.Worksheets(1), Excel.Worksheet)
@@ -539,6 +541,18 @@ Partial Public Class Form1
         Catch ex As Exception
             MsgBox("Error!" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "Error!")
             Call WriteLog("Log.txt", "学年末データ書込エラー" & ex.Message)
+            'エクセルを保存せずに閉じる
+            Try
+                If objWorkbook IsNot Nothing Then
+                    objExcel.DisplayAlerts = False
+                    objWorkbook.Close(False)
+                End If
+                If objExcel IsNot Nothing Then
+                    objExcel.Quit()
+                    MRComObject(objExcel, False)
+                End If
+            Catch
+            End Try
             ' Finally still runs after this Exit Sub, closing the progress window and resetting
             ' the cursor.
             Exit Sub
