@@ -17,11 +17,11 @@ Partial Public Class Form1
         ' The default cursor is restored in Finally.
         Me.Cursor = Cursors.WaitCursor
 
+        Dim exlBooks As Excel.Workbooks = Nothing
+        Dim exlBook As Excel.Workbook = Nothing
+        Dim exlApp As Excel.Application = Nothing
         Try
             'オブジェクト作成
-            Dim exlBooks As Excel.Workbooks
-            Dim exlBook As Excel.Workbook
-            Dim exlApp As Excel.Application
             Dim exlSheet As Excel.Worksheet
             Dim xlSheet As Excel.Range
             Dim xlRange As Excel.Range
@@ -1012,6 +1012,20 @@ Partial Public Class Form1
             ' written to Log.txt.
             MsgBox("Error!" & Chr(13) & Chr(10) & ex.Message, MsgBoxStyle.Exclamation, "Error!")
             WriteLog("Log.txt", "書込エラー" & ex.Message)
+            Try
+                If exlBook IsNot Nothing Then
+                    exlBook.Close(False)
+                    MRComObject(exlBook, False)
+                End If
+            Catch
+            End Try
+            Try
+                If exlApp IsNot Nothing Then
+                    exlApp.Quit()
+                    MRComObject(exlApp, False)
+                End If
+            Catch
+            End Try
         Finally
             ' The form's bar is reset to 0 in every case; pb closes with its window.
             ProgressBar.Value = 0
