@@ -8,9 +8,9 @@ Partial Public Class Form1
         ' Opens in append mode, creating the file next to the executable on first use. Every call
         ' reopens and closes it, so each entry is flushed at once.
         Dim sw As New System.IO.StreamWriter(Application.StartupPath & "\" & FileName, True)
-        ' "hh" is the 12-hour hour with no AM/PM marker, so a morning and an evening entry at the
-        ' same clock time look identical in the log.
-        sw.WriteLine(Now.ToString("yyyy/MM/dd hh:mm:ss") & " " & App_Ver_sub & "-" & Description)
+        ' "HH" is the 24-hour hour, so a morning and an evening entry at the same clock time stay
+        ' distinct in the log.
+        sw.WriteLine(Now.ToString("yyyy/MM/dd HH:mm:ss") & " " & App_Ver_sub & "-" & Description)
         sw.Close()
     End Sub
 #End Region
