@@ -187,30 +187,37 @@ Partial Public Class Form1
                             ' File.Copy without overwrite throws if the target exists; the delete
                             ' above keeps this from happening.
                             IO.File.Copy(FileT, Application.StartupPath & "\学年末データ.xls")
+                            DeleteTemp(FileT)
                         Case 2
                             Dim FileT As String = IO.Path.GetTempFileName & ".xls"
                             IO.File.WriteAllBytes(FileT, My.Resources.学期末データ_T)
                             IO.File.Copy(FileT, Application.StartupPath & "\学年末データ.xls")
+                            DeleteTemp(FileT)
                         Case 3
                             Dim File3 As String = IO.Path.GetTempFileName & ".xls"
                             IO.File.WriteAllBytes(File3, My.Resources.学期末データ_3)
                             IO.File.Copy(File3, Application.StartupPath & "\学年末データ.xls")
+                            DeleteTemp(File3)
                         Case 4
                             Dim File4 As String = IO.Path.GetTempFileName & ".xls"
                             IO.File.WriteAllBytes(File4, My.Resources.学期末データ_4)
                             IO.File.Copy(File4, Application.StartupPath & "\学年末データ.xls")
+                            DeleteTemp(File4)
                         Case 5
                             Dim FileK As String = IO.Path.GetTempFileName & ".xls"
                             IO.File.WriteAllBytes(FileK, My.Resources.学期末データ_K)
                             IO.File.Copy(FileK, Application.StartupPath & "\学年末データ.xls")
+                            DeleteTemp(FileK)
                         Case 6
                             Dim FileK As String = IO.Path.GetTempFileName & ".xls"
                             IO.File.WriteAllBytes(FileK, My.Resources.学期末データ_K)
                             IO.File.Copy(FileK, Application.StartupPath & "\学年末データ.xls")
+                            DeleteTemp(FileK)
                         Case Else
                             Dim FileK As String = IO.Path.GetTempFileName & ".xls"
                             IO.File.WriteAllBytes(FileK, My.Resources.学期末データ_K)
                             IO.File.Copy(FileK, Application.StartupPath & "\学年末データ.xls")
+                            DeleteTemp(FileK)
                     End Select
 
                 Catch ex As Exception
@@ -223,9 +230,16 @@ Partial Public Class Form1
                 Dim File As String = IO.Path.GetTempFileName & ".xls"
                 IO.File.WriteAllBytes(File, My.Resources.学期末データ_K)
                 IO.File.Copy(File, Application.StartupPath & "\学年末データ.xls")
+                DeleteTemp(File)
             End If
         End If
 
+    End Sub
+
+    ' Removes the template copy and the empty file that GetTempFileName created.
+    Private Sub DeleteTemp(ByVal FileX As String)
+        IO.File.Delete(FileX)
+        IO.File.Delete(IO.Path.ChangeExtension(FileX, Nothing))
     End Sub
 
     Private Sub 書出セル設定変更ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 書出セル番号変更ToolStripMenuItem.Click

@@ -36,10 +36,13 @@ Public Module YearEndTests
         Return F
     End Function
 
-    ' Equal marks are disabled; differing ones are red and show 前期 with 後期 in Tag, and a
-    ' double-click swaps the two.
+    ' The template copy leaves no file in the temp folder. Equal marks are disabled; differing ones
+    ' are red and show 前期 with 後期 in Tag, and a double-click swaps the two.
     Sub YearEndCompare()
+        Dim Temps As Func(Of String()) = Function() Directory.GetFiles(Path.GetTempPath(), "tmp*.tmp*")
+        Dim Before As String() = Temps()
         Dim F As Form1 = YearEnd()
+        Check(Not Temps().Except(Before).Any(), "no template copy left in the temp folder")
         Check(Not Lbl(F, "Lbl1Koku_1").Enabled, "equal mark disabled")
         For Each Shown As String() In {New String() {"Lbl2San_2", "C", "B"}, New String() {"Lbl1Kou_1", "○", "-"}, New String() {"Lbl3Sei_1", "B", "A"}}
             Dim L As Label = Lbl(F, Shown(0))
