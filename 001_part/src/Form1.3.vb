@@ -187,6 +187,7 @@ Partial Public Class Form1
         Dim StreamReader As StreamReader = New StreamReader(Application.StartupPath & "\個人設定.seia")
         ' Defaults to 1 so that a file without a grade line falls back to 低学年用.
         Dim GakuNen_KojinSetting As Integer = 1
+        Try
         ' Lines are read in a fixed order: 1 Txt_Heisei, 2 TxtTannin, 3 grade number, 4 Num_Kumi
         ' value, 5 前期 or 後期. ReadLine returns Nothing past the end and Len(Nothing) is 0, so a
         ' short file skips the grade, class and semester steps.
@@ -225,7 +226,9 @@ Partial Public Class Form1
 
         ' The reader is closed before GakunenHantei runs, because its exception on a bad grade
         ' would otherwise skip the Close.
-        StreamReader.Close()
+        Finally
+            StreamReader.Close()
+        End Try
         GakunenHantei(GakuNen_KojinSetting)
     End Sub
 #End Region
