@@ -796,6 +796,7 @@ Partial Public Class Form1
             ' This clears the form's own progress bar. The bar that advanced during the build
             ' belongs to the progress window.
             ProgressBar.Value = 0
+            If Not PW.IsDisposed Then PW.Close()
             Me.Cursor = Cursors.Default
         End Try
     End Sub

@@ -2,6 +2,7 @@
 ' データ読込 and its menus and start-up question, the clears, the band and grade controls, and the
 ' smaller menus and keys. Workbooks are read back through NPOI.
 Imports System.IO
+Imports System.Linq
 Imports System.Reflection
 Imports NPOI.HSSF.UserModel
 Imports NPOI.SS.UserModel
@@ -76,6 +77,12 @@ Public Module TermJobsTests
         F.TabControl1.SelectedIndex = 1 : Application.DoEvents()
         Check(F.P_Name3.Visible AndAlso Not F.P_Name4.Visible, "row 3 shown, row 4 hidden")
         Same(5 + 27 * 3, F.Line1.Height, "line height")
+        ' With the workbook gone since the start, 設定 shows the error, and its progress window closes.
+        File.Delete(P) : F.TabControl1.SelectedIndex = 0
+        Answer(DialogResult.OK)
+        F.Btn_Setting.PerformClick()
+        Check(Saw("ERROR!"), "error box")
+        Check(Not Application.OpenForms.OfType(Of ProgressWindow)().Any(), "progress window closed")
     End Sub
 
     ' 出欠席データも同期 in 後期: sheet 1's BE–CB counts go to the pupil sheet's months 10 to 3.
