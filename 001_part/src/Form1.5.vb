@@ -22,6 +22,7 @@ Partial Public Class Form1
         Dim PhpControlCollection = CreateControlCollection(Me)
 
         xlApp = New Microsoft.Office.Interop.Excel.Application()
+        Try
         xlBooks = xlApp.Workbooks
         xlBook = xlBooks.Open(xlFilePath)
         xlSheet = xlBook.Worksheets(1)
@@ -192,6 +193,7 @@ Partial Public Class Form1
                         ' Student n is on sheet n + 2, so student 1 is sheet 3 and student 40 is
                         ' sheet 42. The workbook needs at least 42 sheets whenever this branch
                         ' runs.
+                        MRComObject(xlSheet, False)
                         xlSheet = xlBook.Worksheets(TeiSheetNo)
                         xlCells = xlSheet.Cells
                         If ChBox_PageSet.Checked = True Then
@@ -252,6 +254,7 @@ Partial Public Class Form1
                     Dim ChugkCount As Integer
                     For ChugkCount = 1 To 40
                         Dim ChugSheetNo As Integer = ChugkCount + 2
+                        MRComObject(xlSheet, False)
                         xlSheet = xlBook.Worksheets(ChugSheetNo)
                         xlCells = xlSheet.Cells
 
@@ -302,6 +305,7 @@ Partial Public Class Form1
                     Dim KuogkCount As Integer
                     For KuogkCount = 1 To 40
                         Dim KougSheetNo As Integer = KuogkCount + 2
+                        MRComObject(xlSheet, False)
                         xlSheet = xlBook.Worksheets(KougSheetNo)
                         xlCells = xlSheet.Cells
                         If ChBox_PageSet.Checked = True Then
@@ -1129,7 +1133,11 @@ Partial Public Class Form1
         ' overwritten in place rather than saved under a new name.
         xlBook.Save()
 
-        xlBook.Close()
+        Finally
+        If xlBook IsNot Nothing Then
+            xlApp.DisplayAlerts = False
+            xlBook.Close(False)
+        End If
 
         xlApp.DisplayAlerts = True
 
@@ -1140,6 +1148,7 @@ Partial Public Class Form1
 
         xlApp.Quit()
         MRComObject(xlApp, False)
+        End Try
 
     End Sub
 
