@@ -23,25 +23,30 @@ Partial Public Class Form1
             WebBrowser1.Navigate("http://news-portal.example/")
 
             'インターネットから文字列をとるプログラム
-            Dim w As New System.Net.WebClient
-            'ダウンロード先のファイルの保存するパス名を指定する
-            Dim fileName As String = System.IO.Path.GetTempFileName()
-            'ダウンロードする
-            w.DownloadFile("http://news-portal.example/news.txt", fileName)
+            Using w As New System.Net.WebClient
+                'ダウンロード先のファイルの保存するパス名を指定する
+                Dim fileName As String = System.IO.Path.GetTempFileName()
+                Try
+                    'ダウンロードする
+                    w.DownloadFile("http://news-portal.example/news.txt", fileName)
 
-            'ファイルを開く
-            Dim sr As New System.IO.StreamReader(fileName, System.Text.Encoding.GetEncoding("Shift-JIS"))
-            ' The first line goes in alone so the text does not start with a blank line. On an
-            ' empty file ReadLine returns Nothing and the box ends up empty.
-            News.Text = sr.ReadLine()
-            '内容を順番に読み込む。EndOfStream は最後まで読み込んだかのチェック
-            While Not sr.EndOfStream
-                News.Text = News.Text & vbCrLf & sr.ReadLine()
-            End While
-            'ファイルを閉じる
-            sr.Close()
-            '一時ファイルとして作成されたファイルは削除する
-            System.IO.File.Delete(fileName)
+                    'ファイルを開く
+                    Using sr As New System.IO.StreamReader(fileName, System.Text.Encoding.GetEncoding("Shift-JIS"))
+                        ' The first line goes in alone so the text does not start with a blank line. On an
+                        ' empty file ReadLine returns Nothing and the box ends up empty.
+                        News.Text = sr.ReadLine()
+                        '内容を順番に読み込む。EndOfStream は最後まで読み込んだかのチェック
+                        While Not sr.EndOfStream
+                            News.Text = News.Text & vbCrLf & sr.ReadLine()
+                        End While
+                        'ファイルを閉じる
+                        sr.Close()
+                    End Using
+                Finally
+                    '一時ファイルとして作成されたファイルは削除する
+                    System.IO.File.Delete(fileName)
+                End Try
+            End Using
 
         Catch ex As Exception
 
