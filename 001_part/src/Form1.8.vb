@@ -37,12 +37,12 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Excel_DataLoad(ByVal Gakki_Folde As String, ByVal FOLDE_Name As String, ByVal EXL_Name As String)
         Try
-            Dim Range As Excel.Range
-            Dim Cell As Excel.Range
-            Dim ExlApp As Excel.Application
-            Dim ExlBooks As Excel.Workbooks
-            Dim ExlBook As Excel.Workbook
-            Dim ExlSheet As Excel.Worksheet
+            Dim Range As Excel.Range = Nothing
+            Dim Cell As Excel.Range = Nothing
+            Dim ExlApp As Excel.Application = Nothing
+            Dim ExlBooks As Excel.Workbooks = Nothing
+            Dim ExlBook As Excel.Workbook = Nothing
+            Dim ExlSheet As Excel.Worksheet = Nothing
             Dim MyControls As Hashtable
             Dim FName As String
 
@@ -288,6 +288,23 @@ Partial Public Class Form1
             Catch ex As Exception
                 MsgBox("Error!" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "Error!")
                 Call WriteLog("Log.txt", "読込エラー" & ex.Message)
+                If Cell IsNot Nothing Then MRComObject(Cell, False)
+                If Range IsNot Nothing Then MRComObject(Range, False)
+                If ExlSheet IsNot Nothing Then MRComObject(ExlSheet, False)
+                Try
+                    If ExlBook IsNot Nothing Then
+                        ExlApp.DisplayAlerts = False
+                        ExlBook.Close()
+                    End If
+                Catch
+                End Try
+                If ExlBook IsNot Nothing Then MRComObject(ExlBook, False)
+                If ExlBooks IsNot Nothing Then MRComObject(ExlBooks, False)
+                Try
+                    If ExlApp IsNot Nothing Then ExlApp.Quit()
+                Catch
+                End Try
+                If ExlApp IsNot Nothing Then MRComObject(ExlApp, False)
             End Try
         Finally
             ProgressBar.Value = 0
