@@ -9,6 +9,15 @@ Partial Public Class Form1
 
         '処理中のカーソル表示
         Me.Cursor = Cursors.WaitCursor
+        Dim xlApp As Excel.Application = Nothing
+
+        Dim xlBooks As Excel.Workbooks = Nothing
+        Dim xlBook As Excel.Workbook = Nothing
+
+        Dim xlSheet As Excel.Worksheet = Nothing
+
+        Dim xlRange As Excel.Range = Nothing
+        Dim xlCell As Excel.Range = Nothing
         Try
             Dim ColHT As Hashtable      '各開始値代入用ハッシュテーブル
             Dim stPath As String        'ファイルパス
@@ -17,15 +26,6 @@ Partial Public Class Form1
 
             Dim idxName As String       'インデックス名代入用
 
-            Dim xlApp As Excel.Application
-
-            Dim xlBooks As Excel.Workbooks
-            Dim xlBook As Excel.Workbook
-
-            Dim xlSheet As Excel.Worksheet
-
-            Dim xlRange As Excel.Range
-            Dim xlCell As Excel.Range
             Dim j As Integer, k As Integer
 
             '開始値用ハッシュテーブル
@@ -277,6 +277,18 @@ Partial Public Class Form1
             MsgBox("Error!" & Chr(13) & Chr(10) & ex.Message, MsgBoxStyle.Exclamation, "Error!")
             ' The log gets the same message the user saw.
             WriteLog("Log.txt", "読込エラー" & ex.Message)
+            If xlCell IsNot Nothing Then MRComObject(xlCell, False)
+            If xlRange IsNot Nothing Then MRComObject(xlRange, False)
+            If xlSheet IsNot Nothing Then MRComObject(xlSheet, False)
+            If xlBook IsNot Nothing Then
+                xlBook.Close(False)
+                MRComObject(xlBook, False)
+            End If
+            If xlBooks IsNot Nothing Then MRComObject(xlBooks, False)
+            If xlApp IsNot Nothing Then
+                xlApp.Quit()
+                MRComObject(xlApp, False)
+            End If
         Finally
             '処理終了時にプログレスバーの状態を戻す
             ProgressBar.Value = 0
