@@ -105,6 +105,8 @@ Public Class Form1
                 TempPath = Path.GetTempFileName & ".xls"
                 File.WriteAllBytes(TempPath, My.Resources.評定)
                 File.Copy(TempPath, Excel_Path)
+                File.Delete(TempPath)
+                File.Delete(Path.ChangeExtension(TempPath, Nothing))
             End If
             .Value = 3
             .Refresh()
