@@ -113,11 +113,12 @@ Public Class Form1
             'オブジェクト変数宣言
             Dim oApp As New Ex.Application
             Dim oBooks As Ex.Workbooks
-            Dim oBook As Ex.Workbook
+            Dim oBook As Ex.Workbook = Nothing
             Dim oSheet As Ex.Worksheet
             Dim i As Integer
             Dim Row As Integer
 
+            Try
             oBooks = oApp.Workbooks
 
             oBook = oBooks.Open(Excel_Path)
@@ -199,6 +200,12 @@ Public Class Form1
             ' Nothing.
             oApp.Quit()
             MRComObject(oApp)
+            Finally
+            ' After an error the workbook is closed unsaved and Excel quits; the caller shows the
+            ' message. On success both were already released and set to Nothing above.
+            If oBook IsNot Nothing Then oBook.Close(False)
+            If oApp IsNot Nothing Then oApp.Quit()
+            End Try
 
             '進行状況表示ラベルの更新
             Lbl_Prog.Text = "進行状況：評定データ書出完了！"
@@ -218,6 +225,8 @@ Public Class Form1
     ''' </summary>
     Private Sub Btn_Hyotei_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Hyotei.Click
         'エクセルファイルの読み取り
+        Dim oApp As Ex.Application = Nothing
+        Dim oBook As Ex.Workbook = Nothing
         Try
             Cursor = System.Windows.Forms.Cursors.WaitCursor '読み込み処理中はマウスカーソルをビジー表示にします。
             '進行状況表示ラベルの表示
@@ -227,13 +236,12 @@ Public Class Form1
             ProgressBar1.Value = 3
             ProgressBar1.Refresh()
 
-            Dim oApp As New Ex.Application
+            oApp = New Ex.Application
 
             Dim Excel_Path As String '読み込むデータファイル名
             Excel_Path = Lbl_FilePath.Text
             '実行
             Dim oBooks As Ex.Workbooks
-            Dim oBook As Ex.Workbook
             Dim oSheet As Ex.Worksheet
 
             oBooks = oApp.Workbooks
@@ -935,6 +943,9 @@ Error_Exit_Read:
             Lbl_Prog.Text = "進行状況：学年末データ読込完了！"
         Catch ex As Exception
             MsgBox("読込エラー" & vbCrLf & ex.Message, MsgBoxStyle.Critical, "読み込みエラー")
+            ' The workbook is closed unsaved and Excel quits, as the success path does above.
+            If oBook IsNot Nothing Then oBook.Close(False)
+            If oApp IsNot Nothing Then oApp.Quit()
         Finally
             ProgressBar1.Value = 0
             ProgressBar1.Refresh()
