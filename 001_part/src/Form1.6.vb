@@ -18,7 +18,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebGoBtn.Click
+    Private Sub WebGoBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebGoBtn.Click
         Try
             WebBrowser1.Navigate("http://news-portal.example/")
 
