@@ -19,7 +19,7 @@ Partial Public Class Form1
         Dim GakNenStr As String
         ' Controls are looked up below by names built as strings, so the compiler does not catch a
         ' renamed Txt_NameN or Com_DanJyo_NN control.
-        Dim PhpControlCollection = CreateControlCollection(Me)
+        Dim MyControlCollection = CreateControlCollection(Me)
 
         xlApp = New Microsoft.Office.Interop.Excel.Application()
         Try
@@ -90,7 +90,7 @@ Partial Public Class Form1
             TxtStr = "Txt_Name" & CStr(Txtcount)
 
             Range = xlCells(xcel_row, 2)
-            Range.Value = PhpControlCollection(TxtStr).Text
+            Range.Value = MyControlCollection(TxtStr).Text
             MRComObject(Range, False)
         Next Txtcount
 
@@ -104,7 +104,7 @@ Partial Public Class Form1
             ' Column 81 is CC on the same rows 4 to 43. When no item is selected, SelectedItem is
             ' Nothing and no value is written to the cell.
             Range = xlCells(xcel_row, 81)
-            Range.Value = PhpControlCollection(ComboCountStr).SelectedItem
+            Range.Value = MyControlCollection(ComboCountStr).SelectedItem
             MRComObject(Range, False)
         Next ComboCount
 
@@ -125,7 +125,7 @@ Partial Public Class Form1
 
             Range = xlCells(xcel_row, 2)
             TxtStr = "Txt_Name" & CStr(NameCount)
-            Range.Value = PhpControlCollection(TxtStr).Text
+            Range.Value = MyControlCollection(TxtStr).Text
             MRComObject(Range, False)
 
         Next NameCount
@@ -245,7 +245,7 @@ Partial Public Class Form1
                         ' The name comes from the same Txt_NameN box used for row n + 3 on sheet 1
                         ' and row n + 9 on sheet 2, so all three places stay in step.
                         Range = xlSheet.Range(Teig_NameCell_Range)
-                        Range.Value = PhpControlCollection(TeiTxtNameStr).Text
+                        Range.Value = MyControlCollection(TeiTxtNameStr).Text
                         MRComObject(Range, False)
                         MRComObject(xlCells, False)
                         '定時制別シート
@@ -297,7 +297,7 @@ Partial Public Class Form1
                         Dim ChugGTxtNameStr As String
                         ChugGTxtNameStr = "Txt_Name" & CStr(ChugkCount)
                         Range = xlSheet.Range(Chug_NameCell_Range)
-                        Range.Value = PhpControlCollection(ChugGTxtNameStr).Text
+                        Range.Value = MyControlCollection(ChugGTxtNameStr).Text
                         MRComObject(Range, False)
                         MRComObject(xlCells, False)
                     Next ChugkCount
@@ -347,7 +347,7 @@ Partial Public Class Form1
                         Dim KoubGTxtNameStr As String
                         KoubGTxtNameStr = "Txt_Name" & CStr(KuogkCount)
                         Range = xlSheet.Range(Koug_NameCell_Range)
-                        Range.Value = PhpControlCollection(KoubGTxtNameStr).Text
+                        Range.Value = MyControlCollection(KoubGTxtNameStr).Text
                         MRComObject(Range, False)
                         MRComObject(xlCells, False)
                     Next KuogkCount
