@@ -15,10 +15,10 @@ Partial Public Class Form1
 
         Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
         Dim ProgressBar1 As System.Windows.Forms.ProgressBar
-        Dim TES_Form2 As New ProgressWindow
-        TES_Form2.Owner = Me
-        TES_Form2.Show()
-        ProgressBar1 = TES_Form2.ProgressBar1
+        Dim PW As New ProgressWindow
+        PW.Owner = Me
+        PW.Show()
+        ProgressBar1 = PW.ProgressBar1
         ' Progress runs 5, 10, 12, then adds 1 at the start of each student and 1 before the
         ' activity marks. Forty students add 80 and reach 92 before the final 100.
         ProgressBar1.Value = 5
@@ -519,7 +519,7 @@ Partial Public Class Form1
             ' Runs on success and on failure, so the progress window closes and the cursor is
             ' reset either way.
             ProgressBar.Value = 0
-            TES_Form2.Close()
+            PW.Close()
             Me.Cursor = System.Windows.Forms.Cursors.Default
         End Try
 
