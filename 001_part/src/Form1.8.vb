@@ -126,9 +126,9 @@ Partial Public Class Form1
                     Else
                         MyControls(P_ControlName).visible = False
                         MyControls(P_ControlName_2).visible = False
-                        MyControls(ControlName).Text = CStr("")
-                        MyControls(ControlName_2).Text = CStr("")
-                        MyControls(ControlName_3).Text = CStr("")
+                        MyControls(ControlName).Text = ""
+                        MyControls(ControlName_2).Text = ""
+                        MyControls(ControlName_3).Text = ""
                     End If
                     MRComObject(Cell, False)
 
