@@ -242,7 +242,7 @@ Partial Public Class Form1
         IO.File.Delete(IO.Path.ChangeExtension(FileX, Nothing))
     End Sub
 
-    Private Sub 書出セル設定変更ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 書出セル番号変更ToolStripMenuItem.Click
+    Private Sub 書出セル番号変更ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 書出セル番号変更ToolStripMenuItem.Click
         Dim rs As New RangeSetForm
         ' Setting Owner keeps the modal dialog tied to this form.
         rs.Owner = Me
