@@ -304,7 +304,7 @@ Public Class Form1
                     End Select
                     ' 国語 has five marks, each scoring A=3, B=2, C=1, so the sum runs from 5 to 15.
                     ' The banding below works like this: 14–15 gives 3; 13 gives 3, or 2 if any
-                    ' mark is C; 8–12 gives 2, or 1 if any mark is C; 6–7 gives 1; any other sum
+                    ' mark is C; 8–12 gives 2, or 1 if any mark is C; 5–7 gives 1; any other sum
                     ' stops the read. Example: A,B,B,B,C sums to 10 and contains a C, so it gives
                     ' 1, while B,B,B,B,B also sums to 10 and gives 2.
                     Dim Total_hyouka As Integer = 0
@@ -378,10 +378,10 @@ Public Class Form1
                         Else
                             Total_hyouka = 2
                         End If
-                    ElseIf Total_hyouka > 5 And Total_hyouka < 8 Then
+                    ElseIf Total_hyouka > 4 And Total_hyouka < 8 Then
                         Total_hyouka = 1
                     Else
-                        ' Reached only for sums outside 6–15. The jump skips the remaining pupils
+                        ' Reached only for sums outside 5–15. The jump skips the remaining pupils
                         ' and the teacher read, but rows already added stay in the grid.
                         MsgBox("Error!　国語の評定値異常", MsgBoxStyle.Critical, "読み込みエラー")
                         GoTo Error_Exit_Read

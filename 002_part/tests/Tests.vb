@@ -127,8 +127,8 @@ Public Module Tests
     End Sub
 
     Sub KokugoBands()
-        Dim Marks() As String = {"AAAAB", "AAABB", "AAAAC", "BBBBB", "ABBBC", "CCCBB", "CCCCB"}
-        Dim Want() As String = {"3", "3", "2", "2", "1", "1", "1"}
+        Dim Marks() As String = {"AAAAB", "AAABB", "AAAAC", "BBBBB", "ABBBC", "CCCBB", "CCCCB", "CCCCC"}
+        Dim Want() As String = {"3", "3", "2", "2", "1", "1", "1", "1"}
         Dim Rows As New List(Of String())
         For Each M As String In Marks
             Rows.Add(Pupil(M, "女", M))
