@@ -219,14 +219,15 @@ Public Class Form1
 
 #Region "評定作成"
     ''' <summary>
-    ''' Reads the evaluation workbook, bands each subject, fills the grid, and then offers to write
-    ''' the grades. The grid is cleared first, so a second read replaces rows instead of adding to
-    ''' them. Dialogs for borderline cases appear during the read.
+    ''' Reads the evaluation workbook, bands each subject, fills the grid, and then, once every row
+    ''' has been read, offers to write the grades. The grid is cleared first, so a second read
+    ''' replaces rows instead of adding to them. Dialogs for borderline cases appear during the read.
     ''' </summary>
     Private Sub Btn_Hyotei_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Hyotei.Click
         'エクセルファイルの読み取り
         Dim oApp As Ex.Application = Nothing
         Dim oBook As Ex.Workbook = Nothing
+        Dim Yomikomi_OK As Boolean = False '全行読込済
         Try
             Cursor = System.Windows.Forms.Cursors.WaitCursor '読み込み処理中はマウスカーソルをビジー表示にします。
             '進行状況表示ラベルの表示
@@ -916,6 +917,7 @@ Public Class Form1
             '担任の読み込み
             oSheet = oBook.Worksheets(2)
             Tannin = oSheet.Range("AQ4").Value
+            Yomikomi_OK = True
 ' Reached both after the last row and by GoTo from a banding error; in either case the workbook is
 ' closed and Excel is quit. On the GoTo path, sheet 1 is still held in oSheet and is released
 ' here, and Tannin keeps whatever value it had before.
@@ -951,7 +953,7 @@ Error_Exit_Read:
             ProgressBar1.Refresh()
             Cursor = System.Windows.Forms.Cursors.Default
         End Try
-        If MsgBox("エクセルデータの読み込みが完了しました。" & Chr(13) & Chr(10) & "続いて評定データの書き出しを開始します。" & Chr(13) & Chr(10) & "※この作業は少し時間がかかることがあります。", MsgBoxStyle.OkOnly, App_Name) = MsgBoxResult.Ok Then
+        If Yomikomi_OK AndAlso MsgBox("エクセルデータの読み込みが完了しました。" & Chr(13) & Chr(10) & "続いて評定データの書き出しを開始します。" & Chr(13) & Chr(10) & "※この作業は少し時間がかかることがあります。", MsgBoxStyle.OkOnly, App_Name) = MsgBoxResult.Ok Then
             Try
                 Hyoutei_Exl_Save()
             Catch ex As Exception

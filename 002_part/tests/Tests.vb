@@ -120,8 +120,11 @@ Public Module Tests
     End Sub
 
     Sub BadRowStopsRead()
-        Dim F As Form1 = Graded(Book(Pupil("一郎", "男"), Pupil("二郎", "男", "BBXX"), Pupil("三郎", "男")), DialogResult.OK)
+        Dim Xls As String = Path.Combine(Application.StartupPath, "評定.xls")
+        File.Delete(Xls)
+        Dim F As Form1 = Graded(Book(Pupil("一郎", "男"), Pupil("二郎", "男", "BBXX"), Pupil("三郎", "男")))
         Check(Saw("読み込みエラー|Error!　国語の評定値異常"), "国語 error box")
+        Check(Not Saw(Done) AndAlso Not File.Exists(Xls), "no 評定.xls written after a stopped read")
         Same(1, F.DataGridView1.RowCount, "rows kept")
         Same("一郎", Grade(F, 0, 1), "row before the bad one")
     End Sub
@@ -147,7 +150,7 @@ Public Module Tests
         For Each M As String In Marks
             Rows.Add(Pupil(M, "男", , M))
         Next
-        Dim F As Form1 = Graded(Book(Rows.ToArray()), DialogResult.Yes, DialogResult.No, DialogResult.Yes, DialogResult.No, DialogResult.OK)
+        Dim F As Form1 = Graded(Book(Rows.ToArray()), DialogResult.Yes, DialogResult.No, DialogResult.Yes, DialogResult.No)
         Check(Saw("Error!　社会の評定値異常"), "社会 error box")
         Same(Want.Length, F.DataGridView1.RowCount, "rows kept")
         For i As Integer = 0 To Want.Length - 1
